@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtSU31 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSU30 As System.Windows.Forms.TextBox
+    Friend WithEvents lblSU30 As System.Windows.Forms.Label
+    Friend WithEvents RadSUOff10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff38 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn38 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff41 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn41 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff42 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn42 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff40 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn40 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff39 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn39 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff47 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn47 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff48 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn48 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff49 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn49 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff50 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn50 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff46 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn46 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff45 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn45 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff44 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn44 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOff43 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadSUOn43 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtSU38 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSU39 As System.Windows.Forms.TextBox
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents txtSU51 As System.Windows.Forms.TextBox
+    Friend WithEvents lblSU51 As System.Windows.Forms.Label
+    Friend WithEvents btnStat1 As System.Windows.Forms.Button
+    Friend WithEvents btnStat2 As System.Windows.Forms.Button
+    Public WithEvents btnStat3 As System.Windows.Forms.Button
+    Friend WithEvents btnStat4 As System.Windows.Forms.Button
+    Friend WithEvents btnStat5 As System.Windows.Forms.Button
+    Friend WithEvents btnStat6 As System.Windows.Forms.Button
+    Friend WithEvents btnStat7 As System.Windows.Forms.Button
+    Public WithEvents lblDestName As System.Windows.Forms.Label
+    Public WithEvents lblDestNumber As System.Windows.Forms.Label
+    Friend WithEvents btnSetupLoad As System.Windows.Forms.Button
+    Friend WithEvents btnSetupCaloSave As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,61 @@
+Partial Class frmMain
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents _Frame_Cal_1 As System.Windows.Forms.GroupBox
+	Public WithEvents _PicCal_0 As System.Windows.Forms.PictureBox
+	Public WithEvents _lblCalStatus_0 As System.Windows.Forms.Label
+	Public WithEvents _lblCalVesselNum_0 As System.Windows.Forms.Label
+	Public WithEvents _lblCalRecords_0 As System.Windows.Forms.Label
+	Public WithEvents _lblText3_0 As System.Windows.Forms.Label
+	Public WithEvents _lblText2_0 As System.Windows.Forms.Label
+	Public WithEvents _lblText1_0 As System.Windows.Forms.Label
+	Public WithEvents _lblPCHost_0 As System.Windows.Forms.Label
+	Public WithEvents _lblTextCal_0 As System.Windows.Forms.Label
+	Public WithEvents _lblCalNum_0 As System.Windows.Forms.Label
+	Public WithEvents _Frame_Cal_0 As System.Windows.Forms.GroupBox
+	Public WithEvents cmdWhoIsThere As System.Windows.Forms.Button
+	Public WithEvents Frame1 As System.Windows.Forms.Panel
+	Public WithEvents CP_Options As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+	Public WithEvents Frame_Cal As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+	Public WithEvents Frame_Setup As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+	Public WithEvents PicCal As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
+	Public WithEvents cmdSelect As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+	Public WithEvents lblCalNum As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblCalRecords As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblCalStatus As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblCalVesselNum As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblPCHost As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblText1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblText2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblText3 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblTextCal As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Friend WithEvents btnSetupNext As System.Windows.Forms.Button
+	Friend WithEvents btnSetupPrev As System.Windows.Forms.Button
+    Public WithEvents SetupFrame8 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame6 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame5 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame4 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame3 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame2 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame1 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame10 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame11 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame12 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame13 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame14 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame15 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame17 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame7 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame16 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame9 As System.Windows.Forms.GroupBox
+    Public WithEvents SetupFrame18 As System.Windows.Forms.GroupBox
+	Friend WithEvents Label13 As System.Windows.Forms.Label
+	Friend WithEvents Label24 As System.Windows.Forms.Label
+	Friend WithEvents Label25 As System.Windows.Forms.Label
+	Friend WithEvents Panel1 As System.Windows.Forms.Panel
+	Friend WithEvents Panel2 As System.Windows.Forms.Panel
+	Friend WithEvents Panel3 As System.Windows.Forms.Panel
+	Friend WithEvents Panel4 As System.Windows.Forms.Panel
+	Friend WithEvents Panel5 As System.Windows.Forms.Panel
+#End Region 
+End Class

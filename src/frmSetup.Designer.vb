@@ -1,0 +1,39 @@
+Partial Class frmSetup
+    Inherits System.Windows.Forms.Form
+    Public WithEvents _comEx_20 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_19 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_18 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_17 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_16 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_15 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_14 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_13 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_12 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_11 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_10 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_9 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_8 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_7 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_6 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_5 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_4 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_3 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_2 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_1 As System.Windows.Forms.ComboBox
+    Public WithEvents _comEx_0 As System.Windows.Forms.ComboBox
+    Public WithEvents Frame8 As System.Windows.Forms.GroupBox
+    Public WithEvents _txtH_24 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_23 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_22 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_21 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_20 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_19 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_18 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_17 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_16 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_15 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_14 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_13 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_12 As System.Windows.Forms.TextBox
+    Public WithEvents _txtH_11 As System.Windows.Forms.TextBox
+End Class
