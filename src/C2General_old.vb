@@ -376,13 +376,13 @@ Module C2General_old
             ' resource; it is not parsed as a date.
             App.Release_Date = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).Comments
             App.Path = System.Reflection.Assembly.GetExecutingAssembly.Location
-            ' Finds the last backslash. For "C:\Prog\Cal2k.exe" the loop ends with i = 8.
-            Do While InStr(i + 1, App.Path, "\") <> 0
-                i = InStr(i + 1, App.Path, "\")
+            ' Finds the last path separator. For "C:\Prog\Cal2k.exe" the loop ends with i = 8.
+            Do While InStr(i + 1, App.Path, System.IO.Path.DirectorySeparatorChar) <> 0
+                i = InStr(i + 1, App.Path, System.IO.Path.DirectorySeparatorChar)
             Loop
 
-            ' Drops the file name and the trailing backslash, so the example above gives
-            ' "C:\Prog". This needs at least one backslash in the location; with none, i stays 0.
+            ' Drops the file name and the trailing separator, so the example above gives
+            ' "C:\Prog". This needs at least one separator in the location; with none, i stays 0.
             App.Path = Left(App.Path, i - 1)
 
             App.DataFiles = "C:\Cal2K_Data"

@@ -10,6 +10,7 @@ Partial Module General
 		ReDim User.info(25, 4)
 		ReDim User.access(25)
 		ReDim User.Calo_to_check(7)
+		ReDim Rx_FW.CommOutQue(600)
 		
 	End Sub
 	

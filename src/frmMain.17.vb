@@ -13,87 +13,87 @@ Partial Friend Class frmMain
         ' Slots 2 to 18 get fresh group boxes, so slots that no permitted frame claims still hold
         ' a control when the loop below hides slots 1 to 18.
         For I = 2 To 18
-            SF.Item(I) = New System.Windows.Forms.GroupBox
+            SF(I) = New System.Windows.Forms.GroupBox
         Next I
 
         If Setup_Status = False Then
             I = 0
             If UserAccess(1, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame1
-                SF.Item(I).Text = SUBlockNames(1)
+                SF(I) = SetupFrame1
+                SF(I).Text = SUBlockNames(1)
             Else
                 SetupFrame1.Visible = False
             End If
 
             If UserAccess(2, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame2
-                SF.Item(I).Text = SUBlockNames(2)
+                SF(I) = SetupFrame2
+                SF(I).Text = SUBlockNames(2)
             Else
                 SetupFrame2.Visible = False
             End If
 
             If UserAccess(3, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame3
-                SF.Item(I).Text = SUBlockNames(3)
+                SF(I) = SetupFrame3
+                SF(I).Text = SUBlockNames(3)
             Else
                 SetupFrame3.Visible = False
             End If
 
             If UserAccess(4, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame4
-                SF.Item(I).Text = SUBlockNames(4)
+                SF(I) = SetupFrame4
+                SF(I).Text = SUBlockNames(4)
             Else
                 SetupFrame4.Visible = False
             End If
 
             If UserAccess(5, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame5
-                SF.Item(I).Text = SUBlockNames(5)
+                SF(I) = SetupFrame5
+                SF(I).Text = SUBlockNames(5)
             Else
                 SetupFrame5.Visible = False
             End If
 
             If UserAccess(6, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame6
-                SF.Item(I).Text = SUBlockNames(6)
+                SF(I) = SetupFrame6
+                SF(I).Text = SUBlockNames(6)
             Else
                 SetupFrame6.Visible = False
             End If
 
             If UserAccess(7, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame7
-                SF.Item(I).Text = SUBlockNames(7)
+                SF(I) = SetupFrame7
+                SF(I).Text = SUBlockNames(7)
             Else
                 SetupFrame7.Visible = False
             End If
 
             If UserAccess(8, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame8
-                SF.Item(I).Text = SUBlockNames(8)
+                SF(I) = SetupFrame8
+                SF(I).Text = SUBlockNames(8)
             Else
                 SetupFrame8.Visible = False
             End If
 
             If UserAccess(9, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame9
-                SF.Item(I).Text = SUBlockNames(9)
+                SF(I) = SetupFrame9
+                SF(I).Text = SUBlockNames(9)
             Else
                 SetupFrame9.Visible = False
             End If
 
             If UserAccess(10, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame10
-                SF.Item(I).Text = SUBlockNames(10)
+                SF(I) = SetupFrame10
+                SF(I).Text = SUBlockNames(10)
             Else
                 SetupFrame10.Visible = False
             End If
@@ -101,8 +101,8 @@ Partial Friend Class frmMain
 
             If UserAccess(11, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame11
-                SF.Item(I).Text = SUBlockNames(11)
+                SF(I) = SetupFrame11
+                SF(I).Text = SUBlockNames(11)
             Else
                 SetupFrame11.Visible = False
             End If
@@ -110,8 +110,8 @@ Partial Friend Class frmMain
 
             If UserAccess(12, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame12
-                SF.Item(I).Text = SUBlockNames(12)
+                SF(I) = SetupFrame12
+                SF(I).Text = SUBlockNames(12)
             Else
                 SetupFrame12.Visible = False
             End If
@@ -119,8 +119,8 @@ Partial Friend Class frmMain
 
             If UserAccess(13, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame13
-                SF.Item(I).Text = SUBlockNames(13)
+                SF(I) = SetupFrame13
+                SF(I).Text = SUBlockNames(13)
             Else
                 SetupFrame13.Visible = False
             End If
@@ -128,40 +128,40 @@ Partial Friend Class frmMain
 
             If UserAccess(14, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame14
-                SF.Item(I).Text = SUBlockNames(14)
+                SF(I) = SetupFrame14
+                SF(I).Text = SUBlockNames(14)
             Else
                 SetupFrame14.Visible = False
             End If
 
             If UserAccess(15, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame15
-                SF.Item(I).Text = SUBlockNames(15)
+                SF(I) = SetupFrame15
+                SF(I).Text = SUBlockNames(15)
             Else
                 SetupFrame15.Visible = False
             End If
 
             If UserAccess(16, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame16
-                SF.Item(I).Text = SUBlockNames(16)
+                SF(I) = SetupFrame16
+                SF(I).Text = SUBlockNames(16)
             Else
                 SetupFrame16.Visible = False
             End If
 
             If UserAccess(17, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame17
-                SF.Item(I).Text = SUBlockNames(17)
+                SF(I) = SetupFrame17
+                SF(I).Text = SUBlockNames(17)
             Else
                 SetupFrame17.Visible = False
             End If
 
             If UserAccess(18, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame18
-                SF.Item(I).Text = SUBlockNames(18)
+                SF(I) = SetupFrame18
+                SF(I).Text = SUBlockNames(18)
             Else
                 SetupFrame18.Visible = False
             End If
@@ -176,46 +176,46 @@ Partial Friend Class frmMain
                 ' to 9 and form a second page, so slot 14 shares slot 5's place.
                 Select Case J
                     Case 1
-                        SF.Item(1).Location = New System.Drawing.Point(8, 48)
+                        SF(1).Location = New System.Drawing.Point(8, 48)
                     Case 2
-                        SF.Item(2).Location = New System.Drawing.Point(224, 48)
+                        SF(2).Location = New System.Drawing.Point(224, 48)
                     Case 3
-                        SF.Item(3).Location = New System.Drawing.Point(440, 48)
+                        SF(3).Location = New System.Drawing.Point(440, 48)
                     Case 4
-                        SF.Item(4).Location = New System.Drawing.Point(8, 200)
+                        SF(4).Location = New System.Drawing.Point(8, 200)
                     Case 5
-                        SF.Item(5).Location = New System.Drawing.Point(224, 200)
+                        SF(5).Location = New System.Drawing.Point(224, 200)
                     Case 6
-                        SF.Item(6).Location = New System.Drawing.Point(440, 200)
+                        SF(6).Location = New System.Drawing.Point(440, 200)
                     Case 7
-                        SF.Item(7).Location = New System.Drawing.Point(8, 352)
+                        SF(7).Location = New System.Drawing.Point(8, 352)
                     Case 8
-                        SF.Item(8).Location = New System.Drawing.Point(224, 352)
+                        SF(8).Location = New System.Drawing.Point(224, 352)
                     Case 9
-                        SF.Item(9).Location = New System.Drawing.Point(440, 352)
+                        SF(9).Location = New System.Drawing.Point(440, 352)
                     Case 10
-                        SF.Item(10).Location = New System.Drawing.Point(8, 48)
+                        SF(10).Location = New System.Drawing.Point(8, 48)
                     Case 11
-                        SF.Item(11).Location = New System.Drawing.Point(224, 48)
+                        SF(11).Location = New System.Drawing.Point(224, 48)
                     Case 12
-                        SF.Item(12).Location = New System.Drawing.Point(440, 48)
+                        SF(12).Location = New System.Drawing.Point(440, 48)
                     Case 13
-                        SF.Item(13).Location = New System.Drawing.Point(8, 200)
+                        SF(13).Location = New System.Drawing.Point(8, 200)
                     Case 14
-                        SF.Item(14).Location = New System.Drawing.Point(224, 200)
+                        SF(14).Location = New System.Drawing.Point(224, 200)
                     Case 15
-                        SF.Item(15).Location = New System.Drawing.Point(440, 200)
+                        SF(15).Location = New System.Drawing.Point(440, 200)
                     Case 16
-                        SF.Item(16).Location = New System.Drawing.Point(8, 352)
+                        SF(16).Location = New System.Drawing.Point(8, 352)
                     Case 17
-                        SF.Item(17).Location = New System.Drawing.Point(224, 352)
+                        SF(17).Location = New System.Drawing.Point(224, 352)
                     Case 18
-                        SF.Item(18).Location = New System.Drawing.Point(440, 352)
+                        SF(18).Location = New System.Drawing.Point(440, 352)
                 End Select
             Next J
             ' Hide everything first, so only the page chosen below is shown.
             For I = 1 To 18
-                SF.Item(I).Visible = False
+                SF(I).Visible = False
             Next I
 
 
@@ -228,17 +228,17 @@ Partial Friend Class frmMain
                 btnSetupPrev.Enabled = False
 
                 For I = 1 To 9
-                    SF.Item(Setup_Calo_Secure(I)).Visible = True
+                    SF(Setup_Calo_Secure(I)).Visible = True
                 Next I
 
                 For I = 10 To Setup_Calo_Secure(0)
-                    SF.Item(Setup_Calo_Secure(I)).Visible = False
+                    SF(Setup_Calo_Secure(I)).Visible = False
                 Next I
 
             Else
 
                 For I = 1 To Setup_Calo_Secure(0)
-                    SF.Item(Setup_Calo_Secure(I)).Visible = True
+                    SF(Setup_Calo_Secure(I)).Visible = True
                 Next I
                 btnSetupPrev.Visible = False
                 btnSetupNext.Visible = False
@@ -255,64 +255,64 @@ Partial Friend Class frmMain
 
             If UserAccess(20, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame20
-                SF.Item(I).Text = SUBlockNames(20)
+                SF(I) = SetupFrame20
+                SF(I).Text = SUBlockNames(20)
             Else
                 SetupFrame20.Visible = False
             End If
 
             If UserAccess(21, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame21
-                SF.Item(I).Text = SUBlockNames(21)
+                SF(I) = SetupFrame21
+                SF(I).Text = SUBlockNames(21)
             Else
                 SetupFrame21.Visible = False
             End If
 
             If UserAccess(22, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame22
-                SF.Item(I).Text = SUBlockNames(22)
+                SF(I) = SetupFrame22
+                SF(I).Text = SUBlockNames(22)
             Else
                 SetupFrame22.Visible = False
             End If
 
             If UserAccess(23, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame23
-                SF.Item(I).Text = SUBlockNames(23)
+                SF(I) = SetupFrame23
+                SF(I).Text = SUBlockNames(23)
             Else
                 SetupFrame23.Visible = False
             End If
 
             If UserAccess(24, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame24
-                SF.Item(I).Text = SUBlockNames(24)
+                SF(I) = SetupFrame24
+                SF(I).Text = SUBlockNames(24)
             Else
                 SetupFrame24.Visible = False
             End If
 
             If UserAccess(25, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame25
-                SF.Item(I).Text = SUBlockNames(25)
+                SF(I) = SetupFrame25
+                SF(I).Text = SUBlockNames(25)
             Else
                 SetupFrame25.Visible = False
             End If
 
             If UserAccess(26, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame26
-                SF.Item(I).Text = SUBlockNames(26)
+                SF(I) = SetupFrame26
+                SF(I).Text = SUBlockNames(26)
             Else
                 SetupFrame26.Visible = False
             End If
 
             If UserAccess(27, 1) > 0 Then
                 I = I + 1
-                SF.Item(I) = SetupFrame27
-                SF.Item(I).Text = SUBlockNames(27)
+                SF(I) = SetupFrame27
+                SF(I).Text = SUBlockNames(27)
             Else
                 SetupFrame27.Visible = False
             End If
@@ -325,21 +325,21 @@ Partial Friend Class frmMain
                 Setup_Calo_Secure(J) = J
                 Select Case J
                     Case 20
-                        SF.Item(20).Location = New System.Drawing.Point(8, 48)
+                        SF(20).Location = New System.Drawing.Point(8, 48)
                     Case 21
-                        SF.Item(21).Location = New System.Drawing.Point(224, 48)
+                        SF(21).Location = New System.Drawing.Point(224, 48)
                     Case 22
-                        SF.Item(22).Location = New System.Drawing.Point(440, 48)
+                        SF(22).Location = New System.Drawing.Point(440, 48)
                     Case 23
-                        SF.Item(23).Location = New System.Drawing.Point(8, 200)
+                        SF(23).Location = New System.Drawing.Point(8, 200)
                     Case 24
-                        SF.Item(24).Location = New System.Drawing.Point(224, 200)
+                        SF(24).Location = New System.Drawing.Point(224, 200)
                     Case 25
-                        SF.Item(25).Location = New System.Drawing.Point(440, 200)
+                        SF(25).Location = New System.Drawing.Point(440, 200)
                     Case 26
-                        SF.Item(26).Location = New System.Drawing.Point(8, 352)
+                        SF(26).Location = New System.Drawing.Point(8, 352)
                     Case 27
-                        SF.Item(27).Location = New System.Drawing.Point(224, 352)
+                        SF(27).Location = New System.Drawing.Point(224, 352)
                 End Select
             Next J
         End If
@@ -355,10 +355,10 @@ Partial Friend Class frmMain
         ' Slots 1 to 9 can be hidden by number directly because the first branch maps each
         ' position to its own slot.
         For I = 1 To 9
-            SF.Item(I).Visible = False
+            SF(I).Visible = False
         Next
         For I = 10 To Setup_Calo_Secure(0)
-            SF.Item(Setup_Calo_Secure(I)).Visible = True
+            SF(Setup_Calo_Secure(I)).Visible = True
         Next
         btnSetupNext.Enabled = False
         btnSetupPrev.Enabled = True
@@ -371,10 +371,10 @@ Partial Friend Class frmMain
         'Setup Previous Button For screens with more then 9 windows
         Dim I As Integer
         For I = 10 To Setup_Calo_Secure(0)
-            SF.Item(Setup_Calo_Secure(I)).Visible = False
+            SF(Setup_Calo_Secure(I)).Visible = False
         Next
         For I = 1 To 9
-            SF.Item(Setup_Calo_Secure(I)).Visible = True
+            SF(Setup_Calo_Secure(I)).Visible = True
         Next
         btnSetupNext.Enabled = True
         btnSetupPrev.Enabled = False
@@ -502,40 +502,40 @@ Partial Friend Class frmMain
                 ' Each checked On button n sets bit n-1 (1, 2, 4 ... 32). Val turns empty or
                 ' non-numeric text into 0. All sets run before any clears, so if both buttons of a
                 ' bit are checked, the clear wins.
-                If SUBlock16ROn.Item(1).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 1)
-                If SUBlock16ROn.Item(2).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 2)
-                If SUBlock16ROn.Item(3).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 4)
-                If SUBlock16ROn.Item(4).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 8)
-                If SUBlock16ROn.Item(5).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 16)
-                If SUBlock16ROn.Item(6).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 32)
+                If SUBlock16ROn(1).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 1)
+                If SUBlock16ROn(2).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 2)
+                If SUBlock16ROn(3).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 4)
+                If SUBlock16ROn(4).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 8)
+                If SUBlock16ROn(5).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 16)
+                If SUBlock16ROn(6).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) Or 32)
                 ' Each checked Off button n masks with 255 minus that bit, e.g. button 3 gives 255
                 ' - 4 = 251. The mask also drops anything above 255. Example: text 5 with On 2 and
                 ' Off 1 checked gives 5 Or 2 = 7, then 7 And 254 = 6.
-                If SUBlock16ROff.Item(1).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 254)
-                If SUBlock16ROff.Item(2).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 253)
-                If SUBlock16ROff.Item(3).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 251)
-                If SUBlock16ROff.Item(4).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 247)
-                If SUBlock16ROff.Item(5).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 239)
-                If SUBlock16ROff.Item(6).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 223)
+                If SUBlock16ROff(1).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 254)
+                If SUBlock16ROff(2).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 253)
+                If SUBlock16ROff(3).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 251)
+                If SUBlock16ROff(4).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 247)
+                If SUBlock16ROff(5).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 239)
+                If SUBlock16ROff(6).Checked = True Then SUBlock16T(1).Text = CStr(CLng(Val(SUBlock16T(1).Text)) And 223)
 
             Case 17
 
-                If SUBlock17ROn.Item(1).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 1)
-                If SUBlock17ROn.Item(2).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 2)
-                If SUBlock17ROn.Item(3).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 4)
-                If SUBlock17ROn.Item(4).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 8)
-                If SUBlock17ROn.Item(5).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 16)
-                If SUBlock17ROn.Item(6).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 32)
+                If SUBlock17ROn(1).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 1)
+                If SUBlock17ROn(2).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 2)
+                If SUBlock17ROn(3).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 4)
+                If SUBlock17ROn(4).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 8)
+                If SUBlock17ROn(5).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 16)
+                If SUBlock17ROn(6).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) Or 32)
                 ' Button pair 7 does not touch a bit of field 1. It writes a whole value into
                 ' field 2 instead: 255 for on, 253 for off.
-                If SUBlock17ROn.Item(7).Checked = True Then SUBlock17T(2).Text = CStr(255)
-                If SUBlock17ROff.Item(1).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 254)
-                If SUBlock17ROff.Item(2).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 253)
-                If SUBlock17ROff.Item(3).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 251)
-                If SUBlock17ROff.Item(4).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 247)
-                If SUBlock17ROff.Item(5).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 239)
-                If SUBlock17ROff.Item(6).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 223)
-                If SUBlock17ROff.Item(7).Checked = True Then SUBlock17T(2).Text = CStr(253)
+                If SUBlock17ROn(7).Checked = True Then SUBlock17T(2).Text = CStr(255)
+                If SUBlock17ROff(1).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 254)
+                If SUBlock17ROff(2).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 253)
+                If SUBlock17ROff(3).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 251)
+                If SUBlock17ROff(4).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 247)
+                If SUBlock17ROff(5).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 239)
+                If SUBlock17ROff(6).Checked = True Then SUBlock17T(1).Text = CStr(CLng(Val(SUBlock17T(1).Text)) And 223)
+                If SUBlock17ROff(7).Checked = True Then SUBlock17T(2).Text = CStr(253)
 
         End Select
     End Sub

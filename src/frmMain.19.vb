@@ -351,7 +351,7 @@ Partial Friend Class frmMain
             md13Year = Year(CaliInfo(befcal, 3)) - 2000
         End If
         md13Month = Month(CaliInfo(befcal, 3))
-        md13Day = Day(CaliInfo(befcal, 3))
+        md13Day = Microsoft.VisualBasic.Day(CaliInfo(befcal, 3))
         PrintLine(5, Val(md13Day)) 'day
         ' The month sits in the high nibble and the year offset in the low one, for example March
         ' 2018 gives 3*16+2 = 50. The offset must stay below 16 or it runs into the month.

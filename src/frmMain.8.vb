@@ -228,14 +228,12 @@ Partial Friend Class frmMain
                     If (WhoisOnline(WhoisOnline(ua, 1), 4) And 64) = 0 Then
                         StatCStatus(ua).Text = "Lid Open"
                         ' Image.FromFile throws if the picture is missing from the program folder.
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\CalorimeterOpen50.jpg")
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "CalorimeterOpen50.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(55, 96)
                         StatPic(ua).Location = New System.Drawing.Point(64, 12)
                     Else
-                        ' Unlike the lid test above, the status text is taken from this slot's own
-                        ' row, not the unit-number row.
-                        StatCStatus(ua).Text = Status_Display(WhoisOnline(ua, 4))
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\Calorimeter60.jpg")
+                        StatCStatus(ua).Text = Status_Display(WhoisOnline(WhoisOnline(ua, 1), 4))
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "Calorimeter60.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(64, 56)
                         StatPic(ua).Location = New System.Drawing.Point(64, 32)
                     End If
@@ -251,12 +249,12 @@ Partial Friend Class frmMain
                     Stat3Ver(ua).Text = StatFields(14) & " : " & WhoisOnline(WhoisOnline(ua, 1), 5)
                     If (WhoisOnline(WhoisOnline(ua, 1), 4) And 64) = 0 Then
                         StatCStatus(ua).Text = "Lid Open"
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\CalorimeterOpen50.jpg")
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "CalorimeterOpen50.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(55, 96)
                         StatPic(ua).Location = New System.Drawing.Point(64, 12)
                     Else
-                        StatCStatus(ua).Text = Status_Display(WhoisOnline(ua, 4))
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\Calorimeter60.jpg")
+                        StatCStatus(ua).Text = Status_Display(WhoisOnline(WhoisOnline(ua, 1), 4))
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "Calorimeter60.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(64, 56)
                         StatPic(ua).Location = New System.Drawing.Point(64, 32)
                     End If
@@ -272,12 +270,12 @@ Partial Friend Class frmMain
                     Stat3Ver(ua).Text = StatFields(14) & " : " & WhoisOnline(WhoisOnline(ua, 1), 5)
                     If (WhoisOnline(WhoisOnline(ua, 1), 4) And 64) = 0 Then
                         StatCStatus(ua).Text = "Lid Open"
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\CalorimeterOpen50.jpg")
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "CalorimeterOpen50.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(55, 96)
                         StatPic(ua).Location = New System.Drawing.Point(64, 12)
                     Else
-                        StatCStatus(ua).Text = Status_Display(WhoisOnline(ua, 4))
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\Calorimeter60.jpg")
+                        StatCStatus(ua).Text = Status_Display(WhoisOnline(WhoisOnline(ua, 1), 4))
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "Calorimeter60.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(64, 56)
                         StatPic(ua).Location = New System.Drawing.Point(64, 32)
                     End If
@@ -293,12 +291,12 @@ Partial Friend Class frmMain
                     Stat3Ver(ua).Text = StatFields(14) & " : " & WhoisOnline(WhoisOnline(ua, 1), 5)
                     If (WhoisOnline(WhoisOnline(ua, 1), 4) And 64) = 0 Then
                         StatCStatus(ua).Text = "Lid Open"
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\CalorimeterOpen50.jpg")
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "CalorimeterOpen50.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(55, 96)
                         StatPic(ua).Location = New System.Drawing.Point(64, 12)
                     Else
-                        StatCStatus(ua).Text = Status_Display(WhoisOnline(ua, 4))
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\Calorimeter60.jpg")
+                        StatCStatus(ua).Text = Status_Display(WhoisOnline(WhoisOnline(ua, 1), 4))
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "Calorimeter60.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(64, 56)
                         StatPic(ua).Location = New System.Drawing.Point(64, 32)
                     End If
@@ -314,12 +312,12 @@ Partial Friend Class frmMain
                     Stat3Ver(ua).Text = StatFields(14) & " : " & WhoisOnline(WhoisOnline(ua, 1), 5)
                     If (WhoisOnline(WhoisOnline(ua, 1), 4) And 64) = 0 Then
                         StatCStatus(ua).Text = "Lid Open"
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\CalorimeterOpen50.jpg")
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "CalorimeterOpen50.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(55, 96)
                         StatPic(ua).Location = New System.Drawing.Point(64, 12)
                     Else
-                        StatCStatus(ua).Text = Status_Display(WhoisOnline(ua, 4))
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\Calorimeter60.jpg")
+                        StatCStatus(ua).Text = Status_Display(WhoisOnline(WhoisOnline(ua, 1), 4))
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "Calorimeter60.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(64, 56)
                         StatPic(ua).Location = New System.Drawing.Point(64, 32)
                     End If
@@ -335,12 +333,12 @@ Partial Friend Class frmMain
                     Stat3Ver(ua).Text = StatFields(14) & " : " & WhoisOnline(WhoisOnline(ua, 1), 5)
                     If (WhoisOnline(WhoisOnline(ua, 1), 4) And 64) = 0 Then
                         StatCStatus(ua).Text = "Lid Open"
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\CalorimeterOpen50.jpg")
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "CalorimeterOpen50.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(55, 96)
                         StatPic(ua).Location = New System.Drawing.Point(64, 12)
                     Else
-                        StatCStatus(ua).Text = Status_Display(WhoisOnline(ua, 4))
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\Calorimeter60.jpg")
+                        StatCStatus(ua).Text = Status_Display(WhoisOnline(WhoisOnline(ua, 1), 4))
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "Calorimeter60.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(64, 56)
                         StatPic(ua).Location = New System.Drawing.Point(64, 32)
                     End If
@@ -356,12 +354,12 @@ Partial Friend Class frmMain
                     Stat3Ver(ua).Text = StatFields(14) & " : " & WhoisOnline(WhoisOnline(ua, 1), 5)
                     If (WhoisOnline(WhoisOnline(ua, 1), 4) And 64) = 0 Then
                         StatCStatus(ua).Text = "Lid Open"
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\CalorimeterOpen50.jpg")
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "CalorimeterOpen50.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(55, 96)
                         StatPic(ua).Location = New System.Drawing.Point(64, 12)
                     Else
-                        StatCStatus(ua).Text = Status_Display(WhoisOnline(ua, 4))
-                        StatPic(ua).Image = Image.FromFile(VB6.GetPath() & "\Calorimeter60.jpg")
+                        StatCStatus(ua).Text = Status_Display(WhoisOnline(WhoisOnline(ua, 1), 4))
+                        StatPic(ua).Image = Image.FromFile(IO.Path.Combine(VB6.GetPath(), "Calorimeter60.jpg"))
                         StatPic(ua).Size = New System.Drawing.Size(64, 56)
                         StatPic(ua).Location = New System.Drawing.Point(64, 32)
                     End If

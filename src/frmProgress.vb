@@ -1,4 +1,4 @@
-Public Class frmProgress1
+Public Class frmProgress
 
 	Public Sub New()
 		MyBase.New()
@@ -150,5 +150,21 @@ Public Class frmProgress1
 		End Try
 
 
+	End Sub
+	' Callers set ProgressTxt, ProgressValue = 0 and ProgressMax, then start this timer; each tick
+	' shows the text and one more step, and at ProgressMax the text is emptied and the window closes.
+	Private Sub Progress_Timer_Tick(ByVal sender As System.Object, _
+	  ByVal e As System.EventArgs) Handles Progress_Timer.Tick
+
+		lblProgress.Text = ProgressTxt
+		If ProgressValue >= ProgressMax Then
+			Progress_Timer.Enabled = False
+			ProgressTxt = ""
+			Me.Close()
+		Else
+			ProgressValue = ProgressValue + 1
+			ProgressBar1.Maximum = ProgressMax
+			ProgressBar1.Value = ProgressValue
+		End If
 	End Sub
 End Class

@@ -1,4 +1,4 @@
-Partial Class frmProgress1
+Partial Class frmProgress
 	Inherits System.Windows.Forms.Form
 
 	'Form overrides dispose to clean up the component list.
@@ -19,6 +19,7 @@ Partial Class frmProgress1
 	Friend WithEvents lblProgress As System.Windows.Forms.Label
 	Friend WithEvents Timer1 As System.Windows.Forms.Timer
 	Public WithEvents Speed_timer As System.Windows.Forms.Timer
+	Public WithEvents Progress_Timer As System.Windows.Forms.Timer
 	Friend WithEvents lblMessage As System.Windows.Forms.Label
 	Friend WithEvents PanelProgress As System.Windows.Forms.Panel
 	Friend WithEvents PanelBG As System.Windows.Forms.Panel
@@ -27,12 +28,13 @@ Partial Class frmProgress1
 	'Do not modify it using the code editor.
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container
-		Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmProgress1))
+		Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmProgress))
 		Me.GroupBox1 = New System.Windows.Forms.GroupBox
 		Me.ProgressBar1 = New System.Windows.Forms.ProgressBar
 		Me.lblProgress = New System.Windows.Forms.Label
 		Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
 		Me.Speed_timer = New System.Windows.Forms.Timer(Me.components)
+		Me.Progress_Timer = New System.Windows.Forms.Timer(Me.components)
 		Me.lblMessage = New System.Windows.Forms.Label
 		Me.PanelBG = New System.Windows.Forms.Panel
 		Me.PanelProgress = New System.Windows.Forms.Panel
@@ -75,6 +77,10 @@ Partial Class frmProgress1
 		'Speed_timer
 		'
 		'
+		'Progress_Timer
+		'
+		Me.Progress_Timer.Interval = 500
+		'
 		'lblMessage
 		'
 		Me.lblMessage.BackColor = System.Drawing.Color.Goldenrod
@@ -107,7 +113,7 @@ Partial Class frmProgress1
 		Me.PanelProgress.Size = New System.Drawing.Size(312, 88)
 		Me.PanelProgress.TabIndex = 5
 		'
-		'frmProgress1
+		'frmProgress
 		'
 		Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
 		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(51, Byte), Integer))
@@ -119,7 +125,7 @@ Partial Class frmProgress1
 		Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
 		Me.MaximizeBox = False
 		Me.MinimizeBox = False
-		Me.Name = "frmProgress1"
+		Me.Name = "frmProgress"
 		Me.ShowInTaskbar = False
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
 		Me.TopMost = True

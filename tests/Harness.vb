@@ -1,0 +1,209 @@
+' What the tests share: one thread with a message loop on which every window of the program lives,
+' the program started behind its key check the way frmSplash starts it, a simulated unit on a
+' socat pair, and an answerer for the program's message boxes and input boxes.
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Module Harness
+
+    Public Work As String
+    Public UnitFile As String
+    Public ReadOnly UnitLog As New List(Of String)
+    Private UiThread As Thread
+    Private ReadOnly Jobs As New Concurrent.BlockingCollection(Of Action)
+    Private Socat, UnitProcess As Process
+    Private Started As Boolean
+
+    ' ---------------- the UI thread ----------------
+
+    ''' <summary>Runs the work on the program's thread and waits for it; its failure is the test's.</summary>
+    Public Sub OnUi(ByVal Job As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(AddressOf UiLoop)
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.IsBackground = True
+            UiThread.Start()
+        End If
+        Dim Failure As Exception = Nothing
+        Dim Done As New ManualResetEventSlim()
+        Jobs.Add(Sub()
+                     Try
+                         If Not Started Then StartProgram()
+                         Job()
+                     Catch ex As Exception
+                         Failure = ex
+                     Finally
+                         Done.Set()
+                     End Try
+                 End Sub)
+        Done.Wait()
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    Private Sub UiLoop()
+        Do
+            Dim Job As Action = Nothing
+            If Jobs.TryTake(Job, 10) Then Job() Else Application.DoEvents()
+        Loop
+    End Sub
+
+    ''' <summary>Lets the program run until the condition holds; fails after the given seconds.</summary>
+    Public Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Double = 15, Optional ByVal What As String = "the condition")
+        Dim Deadline As DateTime = Now.AddSeconds(Seconds)
+        Do Until Condition()
+            If Now > Deadline Then Throw New TimeoutException("Waited " & Seconds & " s for " & What)
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Public Sub Pause(ByVal Seconds As Double)
+        Dim Deadline As DateTime = Now.AddSeconds(Seconds)
+        Do While Now < Deadline
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ' ---------------- the program ----------------
+
+    ' What frmSplash does before and after its key check, then the main window.
+    Private Sub StartProgram()
+        Started = True
+        Set_App()
+        Work = Path.Combine(Path.GetTempPath(), "cal2k-tests-" & Process.GetCurrentProcess().Id)
+        If Directory.Exists(Work) Then Directory.Delete(Work, True)
+        Directory.CreateDirectory(Work)
+        For Each Name As String In {"cal2k_Lang.c2k", "CP-RHDisplay.c2k", "CAL2K.sql"}
+            File.Copy(Path.Combine(App.Path, Name), Path.Combine(Work, Name))
+        Next
+        App.Path = Work
+        Directory.SetCurrentDirectory(Work)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopAll
+        StartUnit()
+        Set_Defaults()
+        CFG.Comp_ID = "Example Instruments Ltd"
+        CFG.Product_Name = "CAL2K"
+        CFG.Version = "3.0"
+        CFG.Port = 1
+        CFG.Display = 1
+        CFG.DecPeriod = True
+        If C_Dist = 0 Then C_Dist = 4687500
+        Load_Lang()
+        Dialogs.Start()
+        frmMain.DefInstance.Visible = True
+        WaitFor(Function() StatCal(1).Visible, 30, "the first scan")
+    End Sub
+
+    ' socat joins the program's COM1 to the simulated unit 1, whose memory is UnitFile.
+    Private Sub StartUnit()
+        UnitFile = Path.Combine(Work, "unit1.txt")
+        File.WriteAllText(UnitFile, "")
+        Dim Pc As String = Path.Combine(Work, "cal2k-pc"), UnitEnd As String = Path.Combine(Work, "cal2k-unit")
+        Socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Pc & " pty,raw,echo=0,link=" & UnitEnd) With {.UseShellExecute = False})
+        Dim Deadline As DateTime = Now.AddSeconds(10)
+        Do Until File.Exists(Pc) AndAlso File.Exists(UnitEnd)
+            If Now > Deadline Then Throw New Exception("socat made no pty pair")
+            Thread.Sleep(50)
+        Loop
+        Environment.SetEnvironmentVariable("COM1", Pc)
+        Dim Exe As String = Path.Combine(Path.GetDirectoryName(GetType(Harness).Assembly.Location), "Cal2kUnit.exe")
+        UnitProcess = Process.Start(New ProcessStartInfo("mono", """" & Exe & """ " & UnitEnd & " 1 " & UnitFile) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        AddHandler UnitProcess.OutputDataReceived, Sub(s, e)
+                                                        If e.Data IsNot Nothing Then SyncLock UnitLog : UnitLog.Add(e.Data) : End SyncLock
+                                                    End Sub
+        UnitProcess.BeginOutputReadLine()
+        WaitFor(Function() UnitSaid("ready"), 20, "the unit")
+    End Sub
+
+    Public Function UnitSaid(ByVal Text As String) As Boolean
+        SyncLock UnitLog
+            Return UnitLog.Any(Function(Line) Line.Contains(Text))
+        End SyncLock
+    End Function
+
+    Public Sub ClearUnitLog()
+        SyncLock UnitLog
+            UnitLog.Clear()
+        End SyncLock
+    End Sub
+
+    Private Sub StopAll(ByVal sender As Object, ByVal e As EventArgs)
+        For Each p As Process In {UnitProcess, Socat}
+            Try
+                If p IsNot Nothing AndAlso Not p.HasExited Then p.Kill()
+            Catch
+            End Try
+        Next
+        Try
+            FileClose()
+            Directory.Delete(Work, True)
+        Catch
+        End Try
+    End Sub
+
+    ' ---------------- the main window's jobs ----------------
+
+    Public ReadOnly Property Main As frmMain
+        Get
+            Return frmMain.DefInstance
+        End Get
+    End Property
+
+    ''' <summary>Scans the units again from the status page and waits for the panels.</summary>
+    Public Sub Scan()
+        Main.btnStatus.PerformClick()
+        WaitFor(Function() PState = 0 AndAlso PBusy = 0 AndAlso Not frmMain.DefInstance.Comm_Wait_RX.Enabled, 30, "the scan")
+        Pause(0.3)
+    End Sub
+
+    Public Sub WriteUnit(ByVal ParamArray Lines() As String)
+        File.WriteAllLines(UnitFile, Lines)
+    End Sub
+
+    Public Function OpenForm(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().LastOrDefault()
+    End Function
+
+End Module
+
+''' <summary>
+''' Answers the program's message boxes and input boxes as they open, keeping what they said.
+''' </summary>
+Friend Module Dialogs
+
+    Public ReadOnly Seen As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    Public InputText As String = ""
+    Private WithEvents Ticker As System.Windows.Forms.Timer
+
+    Public Sub Start()
+        Ticker = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+    End Sub
+
+    Public Sub Clear()
+        Seen.Clear()
+        Answer = DialogResult.OK
+        InputText = ""
+    End Sub
+
+    Public Function Said(ByVal Text As String) As Boolean
+        Return Seen.Any(Function(s) s.Contains(Text))
+    End Function
+
+    Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
+        For Each Box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not Box.Modal OrElse Not Box.Visible Then Continue For
+            If Box.GetType().Name = "MessageBoxForm" Then
+                Dim Message As String = CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box))
+                Seen.Add(Box.Text & ": " & Message)
+                Box.DialogResult = Answer
+            ElseIf Box.GetType() Is GetType(Form) AndAlso Box.Controls.OfType(Of TextBox)().Any() Then
+                Seen.Add(Box.Text & ": " & String.Join(" ", Box.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                Box.Controls.OfType(Of TextBox)().First().Text = InputText
+                Box.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+End Module
