@@ -78,10 +78,10 @@ Partial Module General
                     Next
                     If sum <> md13CheckSum Then
                         ' On a checksum mismatch, step the read address back by one, wrapping
-                        ' COAdr2 from 0 to 256 and borrowing from COAdr1.
+                        ' COAdr2 from 0 to 255 and borrowing from COAdr1.
                         COAdr2 = COAdr2 - 1
-                        If COAdr2 = 0 Then
-                            COAdr2 = 256
+                        If COAdr2 < 0 Then
+                            COAdr2 = 255
                             COAdr1 = COAdr1 - 1
                         End If
                     Else  'all is OK so record into DB
@@ -121,8 +121,8 @@ Partial Module General
                     Next
                     If sum <> md13CheckSum Then
                         COAdr2 = COAdr2 - 1
-                        If COAdr2 = 0 Then
-                            COAdr2 = 256
+                        If COAdr2 < 0 Then
+                            COAdr2 = 255
                             COAdr1 = COAdr1 - 1
                         End If
                     Else  'all is OK so record into DB

@@ -280,8 +280,8 @@ Partial Friend Class frmMain
 	End Sub
 	
 	Private Sub btnDisplay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnDisplay.Click
-		Dim BtuForm As New frmResultH
-		BtuForm.Visible = True
+		' The shared instance, so that the layout editor's refresh reaches the list on screen.
+		frmResultH.DefInstance.Visible = True
 	End Sub
 	
 	Private Sub MenuItem30_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)

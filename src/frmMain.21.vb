@@ -36,22 +36,22 @@ Partial Friend Class frmMain
         Try
             Try
                 ' test for existence
-                FileOpen(7, User.Last_Dir_Used & "\" & User.File_Name & ".CSV", OpenMode.Input)
+                FileOpen(7, User.File_DIR & "\" & User.File_Name & ".CSV", OpenMode.Input)
                 ' An existing but empty file still needs its title and column headers.
                 If EOF(7) Then
                     FileClose(7)
                     ' There is a 0 length file so overwrite the column headers
-                    FileOpen(7, User.Last_Dir_Used & "\" & User.File_Name & ".CSV", OpenMode.Append)
+                    FileOpen(7, User.File_DIR & "\" & User.File_Name & ".CSV", OpenMode.Append)
                     PrintLine(7, "Cal2k Automated Export File")
                     Call Export_Columns()
                 Else
                     FileClose(7)
                     ' there is an existing file so just open it
-                    FileOpen(7, User.Last_Dir_Used & "\" & User.File_Name & ".CSV", OpenMode.Append)
+                    FileOpen(7, User.File_DIR & "\" & User.File_Name & ".CSV", OpenMode.Append)
                 End If
             Catch ex As Exception
                 ' test failed to file doesn't exist so create new file with headers for leter
-                FileOpen(7, User.Last_Dir_Used & "\" & User.File_Name & ".CSV", OpenMode.Append)
+                FileOpen(7, User.File_DIR & "\" & User.File_Name & ".CSV", OpenMode.Append)
                 'write to file The Column headers
                 PrintLine(7, "Cal2k Automated Export File")
                 Call Export_Columns()

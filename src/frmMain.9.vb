@@ -107,8 +107,9 @@ Partial Friend Class frmMain
                 Msg = "Downloading that memory data from the unit - CMD13"
 
                 ' COAdr1 and COAdr2 form a 16-bit record index (high * 256 + low). The download
-                ' ends on the last index (count - 1) or when the unit reports no records.
-                If (WhoisOnline(DestID, 3) = 0) Or (COAdr1 * 256 + COAdr2 = WhoisOnline(DestID, 3) - 1) Then
+                ' ends once the last index (count - 1) has been fetched, or when the unit reports
+                ' no records.
+                If (WhoisOnline(DestID, 3) = 0) Or (COOrg <> 0 And COAdr1 * 256 + COAdr2 = WhoisOnline(DestID, 3) - 1) Then
                     lbldownload.Text = "DONE uploading " & WhoisOnline(C_Num, 3) & " records"
 
                     PState = 0

@@ -61,7 +61,7 @@ Friend Class frmResultH
 	''' <summary>
 	''' Writes the column titles to the report and, while exporting, the CSV header line. The caller
 	''' must have file 12 open, and file 8 as well when Export_File is True. The ListView columns
-	''' are only cleared here.
+	''' are made again in screen-position order, column 7 giving their width.
 	''' </summary>
 	Private Sub MakeColumns()
 		Dim I As Short
@@ -71,7 +71,8 @@ Friend Class frmResultH
 		' The outer loop walks positions 1 to RHDis(0, 0), and the inner loop finds the fields at
 		' each position. Titles therefore come out in position order, not field order. A position
 		' of 0 leaves a field out. Two fields with the same position both appear, in field order.
-		' Column 5 holds the report position, column 6 the export position and column 3 the title.
+		' Column 4 holds the screen position, column 5 the report position, column 6 the export
+		' position and column 3 the title.
 		For I = 1 To RHDis(0, 0)
 			Dim J As Short
 			For J = 0 To RHDis(0, 0)
@@ -81,6 +82,10 @@ Friend Class frmResultH
 					' the report columns line up. For example, "Mass" gets ten trailing spaces,
 					' and a 20-character title keeps only its first 14.
 					Print(12, Strings.Left(RHDis(J, 3) & "              ", 14))
+				End If
+				
+				If Val(RHDis(J, 4)) = I And Val(RHDis(J, 4)) <> 0 Then
+					.Columns.Add(RHDis(J, 3), CInt(Val(RHDis(J, 7))), HorizontalAlignment.Left)
 				End If
 				
 				If Val(RHDis(J, 6)) = I And Val(RHDis(J, 6)) <> 0 Then

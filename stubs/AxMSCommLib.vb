@@ -7,7 +7,8 @@
 ' arrived and empties it; Output writes a string. Characters map to bytes as the Visual Basic
 ' runtime's Chr and Asc map them. A port that cannot be opened raises error 8002 (invalid port
 ' number), as the control does. A device once opened stays open underneath, so that a blocked
-' read never takes bytes meant for a later opening of the same device.
+' read never takes bytes meant for a later opening of the same device. Reading and writing go
+' through two streams, as one stream's buffer is not shared safely between two threads.
 Namespace Global.AxMSCommLib
 
     Public Class AxMSComm
@@ -16,7 +17,7 @@ Namespace Global.AxMSCommLib
 
         Public Event OnComm As EventHandler
 
-        Private Shared ReadOnly Devices As New Collections.Generic.Dictionary(Of String, IO.FileStream)
+        Private Shared ReadOnly Devices As New Collections.Generic.Dictionary(Of String, IO.FileStream())
         Private Shared ReadOnly Owners As New Collections.Generic.Dictionary(Of IO.FileStream, AxMSComm)
         Private Port As IO.FileStream
         Private Context As Threading.SynchronizationContext
@@ -49,17 +50,18 @@ Namespace Global.AxMSCommLib
                         Try
                             Dim Stty As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("stty", "-F " & Device & " 9600 raw -echo") With {.UseShellExecute = False, .RedirectStandardError = True})
                             Stty.WaitForExit()
-                            Devices(Device) = New IO.FileStream(Device, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite, 1)
+                            Devices(Device) = {New IO.FileStream(Device, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, 1),
+                                               New IO.FileStream(Device, IO.FileMode.Open, IO.FileAccess.Write, IO.FileShare.ReadWrite, 1)}
                         Catch ex As Exception
                             Err.Raise(8002, "AxMSComm", "Invalid Port Number")
                         End Try
-                        Dim Stream As IO.FileStream = Devices(Device)
+                        Dim Stream As IO.FileStream = Devices(Device)(0)
                         Dim Reader As New Threading.Thread(Sub() ReadLoop(Stream))
                         Reader.IsBackground = True
                         Reader.Start()
                     End If
-                    Port = Devices(Device)
-                    Owners(Port) = Me
+                    Port = Devices(Device)(1)
+                    Owners(Devices(Device)(0)) = Me
                 End SyncLock
             End Set
         End Property
@@ -100,10 +102,12 @@ Namespace Global.AxMSCommLib
                 End Try
                 If n <= 0 Then Exit Do
                 Dim Owner As AxMSComm
+                Dim Writer As IO.FileStream
                 SyncLock Devices
                     Owner = Owners(Stream)
+                    Writer = Devices.Values.First(Function(Pair) Pair(0) Is Stream)(1)
                 End SyncLock
-                If Owner.Port IsNot Stream Then Continue Do
+                If Owner.Port IsNot Writer Then Continue Do
                 SyncLock Owner.Received
                     For i As Integer = 0 To n - 1
                         Owner.Received.Append(Owner.ByteChar(Buffer(i)))

@@ -53,7 +53,7 @@ Friend Module Harness
         Do Until Condition()
             If Now > Deadline Then Throw New TimeoutException("Waited " & Seconds & " s for " & What)
             Application.DoEvents()
-            Thread.Sleep(10)
+            Thread.Sleep(2)
         Loop
     End Sub
 
@@ -61,7 +61,7 @@ Friend Module Harness
         Dim Deadline As DateTime = Now.AddSeconds(Seconds)
         Do While Now < Deadline
             Application.DoEvents()
-            Thread.Sleep(10)
+            Thread.Sleep(2)
         Loop
     End Sub
 
@@ -80,6 +80,7 @@ Friend Module Harness
         App.Path = Work
         Directory.SetCurrentDirectory(Work)
         AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopAll
+        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopAll
         StartUnit()
         Set_Defaults()
         CFG.Comp_ID = "Example Instruments Ltd"
@@ -153,12 +154,29 @@ Friend Module Harness
     ''' <summary>Scans the units again from the status page and waits for the panels.</summary>
     Public Sub Scan()
         Main.btnStatus.PerformClick()
-        WaitFor(Function() PState = 0 AndAlso PBusy = 0 AndAlso Not frmMain.DefInstance.Comm_Wait_RX.Enabled, 30, "the scan")
+        Idle()
         Pause(0.3)
     End Sub
 
     Public Sub WriteUnit(ByVal ParamArray Lines() As String)
         File.WriteAllLines(UnitFile, Lines)
+    End Sub
+
+    ''' <summary>Rows of the program's database, read straight from its file.</summary>
+    Public Function Query(ByVal Sql As String) As DataTable
+        Using Connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Work, "CAL2K.mdb"))
+            Connection.Open()
+            Dim Table As New DataTable
+            Using Adapter As New Mono.Data.Sqlite.SqliteDataAdapter(Sql, Connection)
+                Adapter.Fill(Table)
+            End Using
+            Return Table
+        End Using
+    End Function
+
+    ''' <summary>Waits until no exchange with the unit is under way.</summary>
+    Public Sub Idle()
+        WaitFor(Function() PState = 0 AndAlso PBusy = 0 AndAlso Not frmMain.DefInstance.Comm_Wait_RX.Enabled, 30, "the line to be quiet")
     End Sub
 
     Public Function OpenForm(Of T As Form)() As T
@@ -175,6 +193,8 @@ Friend Module Dialogs
     Public ReadOnly Seen As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
     Public InputText As String = ""
+    Public FileName As String = ""
+    Public Printed As Drawing.Printing.PrintDocument
     Private WithEvents Ticker As System.Windows.Forms.Timer
 
     Public Sub Start()
@@ -185,6 +205,8 @@ Friend Module Dialogs
         Seen.Clear()
         Answer = DialogResult.OK
         InputText = ""
+        FileName = ""
+        Printed = Nothing
     End Sub
 
     Public Function Said(ByVal Text As String) As Boolean
@@ -198,12 +220,38 @@ Friend Module Dialogs
                 Dim Message As String = CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box))
                 Seen.Add(Box.Text & ": " & Message)
                 Box.DialogResult = Answer
+            ElseIf Box.GetType().Name = "DialogForm" Then
+                Dim Owner As Object = Box.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)
+                Seen.Add(Box.Text)
+                If TypeOf Owner Is FileDialog Then
+                    ' Typed into the file name box and confirmed, as a user does.
+                    GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner).Text = FileName
+                    CType(GetType(FileDialog).GetField("openSaveButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), Button).PerformClick()
+                ElseIf TypeOf Owner Is PrintDialog Then
+                    ' There is no printer here: the pages go to a preview instead.
+                    Printed = CType(Owner, PrintDialog).Document
+                    Printed.PrintController = New Drawing.Printing.PreviewPrintController()
+                    Box.DialogResult = Answer
+                ElseIf TypeOf Owner Is FolderBrowserDialog Then
+                    CType(Owner, FolderBrowserDialog).SelectedPath = FileName
+                    Box.DialogResult = Answer
+                End If
             ElseIf Box.GetType() Is GetType(Form) AndAlso Box.Controls.OfType(Of TextBox)().Any() Then
                 Seen.Add(Box.Text & ": " & String.Join(" ", Box.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
                 Box.Controls.OfType(Of TextBox)().First().Text = InputText
                 Box.DialogResult = Answer
             End If
         Next
+    End Sub
+
+End Module
+
+Friend Module Clicks
+
+    ''' <summary>A link label has no PerformClick: this raises its LinkClicked as a click does.</summary>
+    Public Sub ClickLink(ByVal Link As LinkLabel)
+        Dim Raise As Reflection.MethodInfo = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Raise.Invoke(Link, {New LinkLabelLinkClickedEventArgs(Link.Links(0))})
     End Sub
 
 End Module

@@ -59,12 +59,14 @@ Module Cal2kUnit
         For i As Integer = 0 To 7
             GroupID(i) = 32
         Next
-        Port = New FileStream(args(0), FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+        ' Two streams: one stream's buffer is not shared safely between the reader and the writer.
+        Port = New FileStream(args(0), FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+        Dim Line As New FileStream(args(0), FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
         Dim Reader As New Threading.Thread(Sub()
-                                               Dim b As Integer = Port.ReadByte()
+                                               Dim b As Integer = Line.ReadByte()
                                                Do While b >= 0
                                                    Incoming.Add(b)
-                                                   b = Port.ReadByte()
+                                                   b = Line.ReadByte()
                                                Loop
                                                Incoming.CompleteAdding()
                                            End Sub)
