@@ -4,6 +4,20 @@
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>Every test class belongs to this collection, whose end stops the unit and socat.</summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramFixture)
+End Class
+
+Public Class ProgramFixture
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopAll()
+    End Sub
+End Class
+
 Friend Module Harness
 
     Public Work As String
@@ -40,8 +54,10 @@ Friend Module Harness
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
+    Private Stopping As Boolean
+
     Private Sub UiLoop()
-        Do
+        Do Until Stopping
             Dim Job As Action = Nothing
             If Jobs.TryTake(Job, 10) Then Job() Else Application.DoEvents()
         Loop
@@ -79,8 +95,6 @@ Friend Module Harness
         Next
         App.Path = Work
         Directory.SetCurrentDirectory(Work)
-        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopAll
-        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopAll
         StartUnit()
         Set_Defaults()
         CFG.Comp_ID = "Example Instruments Ltd"
@@ -129,7 +143,9 @@ Friend Module Harness
         End SyncLock
     End Sub
 
-    Private Sub StopAll(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub StopAll()
+        Stopping = True
+        If UiThread IsNot Nothing Then UiThread.Join(5000)
         For Each p As Process In {UnitProcess, Socat}
             Try
                 If p IsNot Nothing AndAlso Not p.HasExited Then p.Kill()
@@ -247,6 +263,11 @@ Friend Module Dialogs
 End Module
 
 Friend Module Clicks
+
+    ''' <summary>Raises a timer's Tick now instead of waiting for its interval.</summary>
+    Public Sub Tick(ByVal Timer As System.Windows.Forms.Timer)
+        GetType(System.Windows.Forms.Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Timer, {EventArgs.Empty})
+    End Sub
 
     ''' <summary>A link label has no PerformClick: this raises its LinkClicked as a click does.</summary>
     Public Sub ClickLink(ByVal Link As LinkLabel)

@@ -1,3 +1,4 @@
+<Collection("Program")>
 Public Class ResultsTests
 
     Private Shared Function Day(ByVal Offset As Integer) As String
@@ -156,6 +157,71 @@ Public Class ResultsTests
                  Assert.Equal(0, Query("SELECT * FROM [Result History]").Rows.Count)
                  Assert.Equal(0, Query("SELECT * FROM [Parameter Change]").Rows.Count)
                  frmResultH.DefInstance.Close()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub The_layout_editor_saves_titles_and_positions_and_the_list_follows()
+        OnUi(Sub()
+                 Dim Saved As String = File.ReadAllText(Path.Combine(Work, "CP-RHDisplay.c2k"))
+                 Try
+                     Main.btnSelect1.PerformClick()
+                     Idle()
+                     Main.btnDisplay.PerformClick()
+                     frmResultH.DefInstance.btnSetup.PerformClick()
+                     Dim Editor As frmSetup = frmSetup.DefInstance
+                     Editor._comBG_1.SelectedItem = "10"
+                     Editor._txtH_1.Text = "Yr"
+                     Assert.True(Editor.btnApply.Enabled)
+                     Editor.btnOK.PerformClick()
+                     Assert.Equal("Yr", frmResultH.DefInstance.ListView1.Columns(9).Text)
+                     Load_RHDisplay()
+                     Assert.Equal("Yr", RHDis(1, 3))
+                     Assert.Equal("10", RHDis(1, 4))
+                 Finally
+                     File.WriteAllText(Path.Combine(Work, "CP-RHDisplay.c2k"), Saved)
+                     Load_RHDisplay()
+                     frmResultH.DefInstance.Close()
+                 End Try
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Automatic_collection_downloads_the_ticked_unit_into_the_csv_file_and_clears_it()
+        OnUi(Sub()
+                 EmptyDatabase()
+                 WriteUnit("RESULT 2025-03-18 09:00 result=12000 mass=1.2 sid=AUTO0001 user=2",
+                           "RESULT 2025-03-18 09:30 result=12500 mass=1.3 sid=AUTO0002 user=2")
+                 User.info(0, 0) = 1
+                 User.info(1, 3) = "operator"
+                 User.info(1, 4) = "secret"
+                 User.Calo_to_check(1) = True
+                 User.AutoDelete = True
+                 User.File_DIR = Work
+                 User.File_Name = "auto"
+                 User.ResultsCheckTime = 30
+                 ' As frmMain_Load starts it when the user settings say so.
+                 Main.AutoResults_timer.Interval = User.ResultsCheckTime * 1000
+                 Main.AutoResults_timer.Enabled = True
+                 Try
+                     Main.btnLock.PerformClick()
+                     Idle()
+                     Tick(Main.AutoResults_timer)
+                     WaitFor(Function() UnitSaid("CMD22") AndAlso Not Flag.AutoResults_BUSY, 60, "an automatic pass")
+                     Dim Csv() As String = File.ReadAllLines(Path.Combine(Work, "auto.CSV"))
+                     Assert.Equal("Cal2k Automated Export File", Csv(0))
+                     Assert.Equal(1, Csv.Where(Function(l) l.Contains("AUTO0001")).Count())
+                     Assert.Equal(1, Csv.Where(Function(l) l.Contains("AUTO0002")).Count())
+                     Assert.Empty(File.ReadAllLines(UnitFile))
+                     Assert.Equal(2, Query("SELECT * FROM [Result History]").Rows.Count)
+                 Finally
+                     Main.AutoResults_timer.Enabled = False
+                     Main.txtUserName.Text = "operator"
+                     Main.txtPassword.Text = "secret"
+                     Main.cmdOK.PerformClick()
+                     User.AutoDelete = False
+                     Idle()
+                 End Try
              End Sub)
     End Sub
 

@@ -1,3 +1,4 @@
+<Collection("Program")>
 Public Class UnitJobsTests
 
     ' The end-to-end check: frmMain's own comm code against the simulated unit over socat.
