@@ -115,8 +115,8 @@ Partial Module General
 		PrintLine(8, "CAL2K setup file")
 		StrBuff = FileName
 		' This strips every folder, so "C:\data\a.txt" is written as "a.txt".
-		Do While Not InStr(StrBuff, "\") = 0
-			StrBuff = Right(StrBuff, Len(StrBuff) - InStr(StrBuff, "\"))
+		Do While Not InStr(StrBuff, System.IO.Path.DirectorySeparatorChar) = 0
+			StrBuff = Right(StrBuff, Len(StrBuff) - InStr(StrBuff, System.IO.Path.DirectorySeparatorChar))
 		Loop
 		PrintLine(8, "File=" & StrBuff)
 		PrintLine(8, "Create Date=" & CreateTime)
@@ -137,7 +137,7 @@ Partial Module General
 		PrintLine(8, "Spike mass             :  " & CStr(Comma_PeriodVal(SUBlock4T(3).Text)))
 		PrintLine(8, "User number            :  " & CStr(Comma_PeriodVal(SUBlock3T(1).Text)))
 		PrintLine(8, "Firing voltage         :  " & CStr(Comma_PeriodVal(SUBlock4T(6).Text)))
-		PrintLine(8, "Start sample ID        :  " & CStr(Comma_PeriodVal(SUBlock3T(2).Text)))
+		PrintLine(8, "Start sample ID        :  " & SUBlock3T(2).Text)
 		PrintLine(8, "Disallowed bomb #1     :  " & CStr(Comma_PeriodVal(SUBlock11T(1).Text)))
 		PrintLine(8, "Disallowed bomb #2     :  " & CStr(Comma_PeriodVal(SUBlock11T(2).Text)))
 		PrintLine(8, "Disallowed bomb #3     :  " & CStr(Comma_PeriodVal(SUBlock11T(3).Text)))
@@ -148,7 +148,7 @@ Partial Module General
 		PrintLine(8, "Disallowed bomb #8     :  " & CStr(Comma_PeriodVal(SUBlock11T(8).Text)))
 		PrintLine(8, "High mass limit        :  " & CStr(Comma_PeriodVal(SUBlock4T(4).Text)))
 		PrintLine(8, "Low mass limit         :  " & CStr(Comma_PeriodVal(SUBlock4T(5).Text)))
-		PrintLine(8, "Group ID               :  " & CStr(Comma_PeriodVal(SUBlock3T(3).Text)))
+		PrintLine(8, "Group ID               :  " & SUBlock3T(3).Text)
 		PrintLine(8, "Initial drift scale    :  " & CStr(Comma_PeriodVal(SUBlock8T(1).Text)))
 		PrintLine(8, "Unlinear Compensation  :  " & CStr(Comma_PeriodVal(SUBlock8T(2).Text)))
 		' The four octets are written as typed, with no Comma_PeriodVal conversion.
@@ -156,9 +156,9 @@ Partial Module General
 		PrintLine(8, "Temp. offset (final)   :  " & CStr(Comma_PeriodVal(SUBlock8T(3).Text)))
 		PrintLine(8, "Ambient Temp. offset   :  " & CStr(Comma_PeriodVal(SUBlock8T(4).Text)))
 		PrintLine(8, "Start record number    :  " & CStr(Comma_PeriodVal(SUBlock14T(3).Text)))
-		PrintLine(8, "Serial number          :  " & CStr(Comma_PeriodVal(SUBlock14T(1).Text)))
-		PrintLine(8, "Service date           :  " & CStr(Comma_PeriodVal(SUBlock14T(4).Text)))
-		PrintLine(8, "Manufacturing info     :  " & CStr(Comma_PeriodVal(SUBlock14T(2).Text)))
+		PrintLine(8, "Serial number          :  " & SUBlock14T(1).Text)
+		PrintLine(8, "Service date           :  " & SUBlock14T(4).Text)
+		PrintLine(8, "Manufacturing info     :  " & SUBlock14T(2).Text)
 		PrintLine(8, "System configuration   :  " & CStr(Comma_PeriodVal(SUBlock17T(1).Text)))
 		PrintLine(8, "System Spare Config    :  " & CStr(Comma_PeriodVal(SUBlock17T(2).Text)))
 

@@ -89,7 +89,7 @@ Partial Module General
                 B36Pos = InStr(1, FileString, "Service date           :")
                 B37Pos = InStr(1, FileString, "Manufacturing info     :")
                 B38Pos = InStr(1, FileString, "System configuration   :")
-                B33Pos = InStr(1, FileString, "System Spare Config    :")
+                B31Pos = InStr(1, FileString, "System Spare Config    :")
 
                 ' Stays True while this line's values are written into the fields, so code that
                 ' checks the flag can tell these changes come from loading.
@@ -131,10 +131,7 @@ Partial Module General
 
                 If B16Pos Then
                     Test = Trim(Mid(FileString, B16Pos + 25, Len(FileString) - 25))
-                    ' Test is a String, so an empty value becomes the text "0" before
-                    ' Period_CommaVal.
-                    If Test = "" Then Test = 0
-                    SUBlock3T(2).Text = Period_CommaVal(Test)
+                    SUBlock3T(2).Text = Test
 
                 End If
 
@@ -192,8 +189,7 @@ Partial Module General
                 End If
                 If B27Pos Then
                     Test = Trim(Mid(FileString, B27Pos + 25, Len(FileString) - 25))
-                    If Test = "" Then Test = 0
-                    SUBlock3T(3).Text = Period_CommaVal(Test)
+                    SUBlock3T(3).Text = Test
                 End If
                 If B28Pos Then
                     Test = Trim(Mid(FileString, B28Pos + 25, Len(FileString) - 25))
@@ -227,14 +223,10 @@ Partial Module General
                 If B32Pos Then SUBlock8T(3).Text = Period_CommaVal(Trim(Mid(FileString, B32Pos + 25, Len(FileString) - 25)))
                 If B33Pos Then SUBlock8T(4).Text = Period_CommaVal(Trim(Mid(FileString, B33Pos + 25, Len(FileString) - 25)))
 
-                If B34Pos Then
-                End If
-                If B35Pos Then
-                End If
-                If B36Pos Then
-                End If
-                If B37Pos Then
-                End If
+                If B34Pos Then SUBlock14T(3).Text = Trim(Mid(FileString, B34Pos + 25, Len(FileString) - 25))
+                If B35Pos Then SUBlock14T(1).Text = Trim(Mid(FileString, B35Pos + 25, Len(FileString) - 25))
+                If B36Pos Then SUBlock14T(4).Text = Trim(Mid(FileString, B36Pos + 25, Len(FileString) - 25))
+                If B37Pos Then SUBlock14T(2).Text = Trim(Mid(FileString, B37Pos + 25, Len(FileString) - 25))
                 If B38Pos Then   'System Configuration
                     ' Stored as trimmed text without Period_CommaVal, and Val reads the number
                     ' back for the bit tests.
@@ -248,8 +240,8 @@ Partial Module General
                     If (Val(SUBlock17T(1).Text) And 32) Then SUBlock17ROn(6).Checked = True Else SUBlock17ROff(6).Checked = True
 
                 End If
-                If B33Pos Then
-                    SUBlock17T(2).Text = Trim(Mid(FileString, B33Pos + 25, Len(FileString) - 25))
+                If B31Pos Then
+                    SUBlock17T(2).Text = Trim(Mid(FileString, B31Pos + 25, Len(FileString) - 25))
                     ' Only the exact value 253 selects the Off button of pair 7. Any other value,
                     ' including text that Val reads as 0, selects On.
                     If Val(SUBlock17T(2).Text) = 253 Then

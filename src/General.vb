@@ -11,6 +11,10 @@ Partial Module General
 		ReDim User.access(25)
 		ReDim User.Calo_to_check(7)
 		ReDim Rx_FW.CommOutQue(600)
+		' 1 shows a setup or vessel frame that holds fields (and locks the vessel fields once read).
+		For Each Frame As Integer In New Integer() {1, 2, 3, 4, 8, 11, 12, 14, 16, 17, 18, 20, 21, 22, 23, 24, 25, 26, 27}
+			UserAccess(Frame, 1) = 1
+		Next
 		
 	End Sub
 	

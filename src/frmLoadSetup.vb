@@ -225,8 +225,8 @@ Public Class frmLoadSetup
         Dim check As Integer
         Dim n As Integer
         For n = 1 To FileList(0, 0)
-            ' LItems is 1-based while e.Index is 0-based, hence the + 1.
-            If n <> e.Index + 1 Then
+            ' The list is sorted, so an item is matched by its place on screen.
+            If LItems(n).Index <> e.Index Then
                 If LItems(n).Checked = True Then
                     check = check + 1
                     If check > 0 Then

@@ -277,7 +277,8 @@ Partial Friend Class frmMain
                     lblDownLoad.Text = lblDownLoad.Text & " "
                 Next shNum0
                 ' Byte 7 is written to the text box and read back with Val. Bits 1, 2, 4, 8, 16
-                ' and 32 then set the six on/off pairs.
+                ' and 32 then set the six on/off pairs, which must not rebuild the byte meanwhile.
+                BuildInProgress = True
                 C2General_old.SUBlock16t(1).Text = Asc(Mid(C2General_old.rx, 7, 1))
                 If Val(C2General_old.SUBlock16t(1).Text) And 1 Then
                     C2General_old.SUBlock16rOn(1).Checked = True
@@ -415,6 +416,7 @@ Partial Friend Class frmMain
                 Else
                     C2General_old.SUBlock17rOn(7).Checked = True
                 End If
+                BuildInProgress = False
 
                 CommSendPing("Ping-Download of setup memory")
 

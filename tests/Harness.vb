@@ -264,6 +264,11 @@ End Module
 
 Friend Module Clicks
 
+    ''' <summary>A key typed into a control.</summary>
+    Public Sub PressKey(ByVal Target As Control, ByVal Key As Char)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {New KeyPressEventArgs(Key)})
+    End Sub
+
     ''' <summary>Raises a timer's Tick now instead of waiting for its interval.</summary>
     Public Sub Tick(ByVal Timer As System.Windows.Forms.Timer)
         GetType(System.Windows.Forms.Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Timer, {EventArgs.Empty})
