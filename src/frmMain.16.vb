@@ -70,6 +70,8 @@ Partial Friend Class frmMain
         ' samples.
         For n As Short = 46 To 1 Step -1
             Dim UseE As String
+            ' The list shows no ticks after a read, so no entry stays marked for deletion.
+            HeapData(n, 0) = 0
             ' Only status codes "170" and "171" are listed. Any other code counts as empty and the
             ' slot is skipped.
             Select Case HeapData(n, 1)
@@ -84,6 +86,7 @@ Partial Friend Class frmMain
             'begin by loading the row items
             If UseE <> "Empty" Then
                 LItems(n) = New System.Windows.Forms.ListViewItem(UseE) ' Insert the status
+                LItems(n).Tag = n ' the HeapData row, as the sorted list does not keep row order
                 LItems(n).SubItems.Add(HeapData(n, 2)) ' Insert the SID
                 LItems(n).SubItems.Add(HeapData(n, 3)) ' Insert the mass
                 'then add them to the Items property of the ListView control

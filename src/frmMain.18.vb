@@ -409,19 +409,19 @@ Partial Friend Class frmMain
 	End Sub
 	
 	''' <summary>
-	''' ListView rows are numbered from 0 and HeapData rows from 1, so row N of the list maps to
-	''' HeapData(N + 1, 0). Column 0 is the selection flag that btnHeapDelete_Click counts. The flag
+	''' Each list item carries its HeapData row in its Tag, as the sorted list does not keep row
+	''' order. Column 0 is the selection flag that btnHeapDelete_Click counts. The flag
 	''' is toggled rather than read from eventArgs.NewValue, so it stays in step with the ticks only
 	''' while ItemCheck fires once for each change.
 	''' </summary>
 	Private Sub ListView1_ItemCheck(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ItemCheckEventArgs) Handles ListView1.ItemCheck
 		Dim I, U As Integer
+		I = ListView1.Items(eventArgs.Index).Tag
 		
-		
-		If HeapData(eventArgs.Index + 1, 0) = 0 Then
-			HeapData(eventArgs.Index + 1, 0) = 1
+		If HeapData(I, 0) = 0 Then
+			HeapData(I, 0) = 1
 		Else
-			HeapData(eventArgs.Index + 1, 0) = 0
+			HeapData(I, 0) = 0
 		End If
 		' Any tick change enables this button, even when the change clears the last selected item.
 		btnHeap(2).Enabled = True

@@ -281,15 +281,15 @@ Partial Friend Class frmMain
         If cnt = 3 Then Call CaliSaveCopy()
         If cnt = 4 Then Call CaliSaveFiddle()
         If cnt = 5 Then
-            ' cnt is reused here, and with Exit For it ends equal to befcal.
+            ' befcal is the first ticked curve, 0 when none is ticked.
             For cnt = 0 To 9
                 If CaliChk(cnt).Checked = True Then
                     befcal = cnt
                     Exit For
                 End If
             Next
-            md13Date = CaliDate(cnt).Text
-            md13SampleID = CaliSID(cnt).Text
+            md13Date = CaliDate(befcal).Text
+            md13SampleID = CaliSID(befcal).Text
             Call CaliSaveFileDo()
         Else
             For cnt = 0 To 9

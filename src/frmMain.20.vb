@@ -130,7 +130,7 @@ Partial Friend Class frmMain
 		TQue(TQue(0)) = Val(w2)
 		TQue(0) = TQue(0) + 1
 		DecFloat(Other_to_BTU(Comma_PeriodVal(CaliInfo(Source, 6))))
-		DecFloat(Comma_PeriodVal(CaliFiddle.Text))
+		DecFloat(Comma_PeriodVal(CaliInfo(Source, 7)) * Comma_PeriodVal(CaliFiddle.Text))
 		
         TQue(TQue(0)) = 255
         TQue(0) = TQue(0) + 1
