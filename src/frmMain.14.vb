@@ -287,9 +287,9 @@ Partial Friend Class frmMain
 		' Before the burner reaches status 4, slots 0 to 20 form a sliding window with the newest
 		' sample always at 20. Each older sample moves down one slot, and the last pos+1 samples
 		' are kept. For pos = 3 the moves are 17←18, 18←19, 19←20, then 20 gets the new reading.
-		' Nothing is stored when status is 4 or more and pos is below 21, or when status is below
-		' 4 and pos is 21 or more.
-		If pos < 21 And TDrawStatus < 4 Then
+		' The firing reading, the first with status 4 or more, still goes to slot 20. Nothing is
+		' stored when status is below 4 and pos is 21 or more.
+		If pos < 21 Then
 			For k = pos - 1 To 0 Step -1
 				TDraw0(20 - k - 1) = TDraw0(20 - k)
 				TDraw1(20 - k - 1) = TDraw1(20 - k)

@@ -33,7 +33,8 @@ Partial Friend Class frmMain
         ush = 16
         ' File number 16 must already be open for output. Each DrawPoint call writes exactly one
         ' comma-separated record, so calling it twice for one reading logs that reading twice.
-        PrintLine(ush, T0 & Comma_Sep() & TDrift(pos) & Comma_Sep() & T1 & Comma_Sep() & T2 & Comma_Sep() & T3 & Comma_Sep() & T4 & Comma_Sep() & T5 & Comma_Sep() & T6 & Comma_Sep() & T7 & Comma_Sep() & T8 & Comma_Sep() & T9 & Comma_Sep() & T10 & Comma_Sep() & T11 & Comma_Sep() & TCalibration_Num & Comma_Sep() & TAmbient_Temp)
+        ' Before the firing the newest reading and its drift sit in slot 20.
+        PrintLine(ush, T0 & Comma_Sep() & TDrift(If(pos < 21, 20, pos)) & Comma_Sep() & T1 & Comma_Sep() & T2 & Comma_Sep() & T3 & Comma_Sep() & T4 & Comma_Sep() & T5 & Comma_Sep() & T6 & Comma_Sep() & T7 & Comma_Sep() & T8 & Comma_Sep() & T9 & Comma_Sep() & T10 & Comma_Sep() & T11 & Comma_Sep() & TCalibration_Num & Comma_Sep() & TAmbient_Temp)
         If pos < 21 Then
             hrs = pos
         Else : hrs = TDrawFirePos

@@ -458,8 +458,8 @@ Partial Friend Class frmMain
                     CommOutput = CommOutput & Chr(13)
                 End If
 
-                'When to stop the button click mass transfer if an error occurs
-                If (Len(CommOutput) = 11) Or (Len(CommOutput) = 8) Then CMD21SendMass = False
+                ' Once the operator's value is in a frame, polling goes on.
+                CMD21SendMass = False
 
                 CommRTH = 1
                 ' An RThreshold of 1 makes MSComm raise its receive event on every incoming

@@ -318,6 +318,8 @@ Public Class frmOperation
         TDActive = True
         Me.Text = CFG.Product_Name & " - Operation Screen   by " & CFG.Comp_ID
         PollTimer.Interval = 900
+        ' An empty queue, so that an edit before the first poll starts at slot 1.
+        TQue(0) = 1
         PollTimer.Enabled = True
 
         frmMain.DefInstance.CommSendPing("Ping-Graph screen load")

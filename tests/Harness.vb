@@ -153,7 +153,6 @@ Friend Module Harness
             End Try
         Next
         Try
-            FileClose()
             Directory.Delete(Work, True)
         Catch
         End Try

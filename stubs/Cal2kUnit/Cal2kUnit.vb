@@ -58,6 +58,7 @@ Module Cal2kUnit
         Next
         For i As Integer = 0 To 7
             GroupID(i) = 32
+            If i < 4 Then SampleID(i) = 32
         Next
         ' Two streams: one stream's buffer is not shared safely between the reader and the writer.
         Port = New FileStream(args(0), FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
@@ -200,7 +201,7 @@ Module Cal2kUnit
             Case 23
                 If ToUnit Then
                     Streaming = Data(0) = 1
-                    If Streaming Then StreamStep = 0
+                    StreamStep = 0
                     Log("CMD23 " & If(Streaming, "start", "stop"))
                 End If
             Case 21
@@ -483,8 +484,12 @@ Module Cal2kUnit
     End Function
 
     ' CMD21 with address 0 is the poll; addresses 1 to 5 carry the operator's mass, sample ID,
-    ' group ID, lid and calibration run.
+    ' group ID, lid and calibration run. A field frame too short for its field is ignored.
     Private Sub Operation(ByVal Org As Byte, ByVal Field As Integer, ByVal Data() As Byte)
+        If Data.Length < {1, 4, 6, 8, 1, 1}(Math.Min(Field, 5)) Then
+            Log("CMD21 field " & Field & " too short, ignored")
+            Return
+        End If
         Select Case Field
             Case 0
                 Dim d(54) As Byte
