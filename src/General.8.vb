@@ -138,8 +138,8 @@ Partial Module General
             For Block As Integer = 0 To Blocks
                 FWData.FWD(Block, 0) = First + Block * 66
                 For I As Integer = 1 To 66
-                    Dim Value As Integer = 255
-                    Image.TryGetValue(First + Block * 66 + I - 1, Value)
+                    Dim Value As Integer
+                    If Not Image.TryGetValue(First + Block * 66 + I - 1, Value) Then Value = 255
                     FWData.FWD(Block, I) = Value
                 Next I
             Next Block

@@ -47,6 +47,9 @@ Friend Module Harness
                      Catch ex As Exception
                          Failure = ex
                      Finally
+                         ' The program's SaveZAFM (run by the main window's settings) writes the
+                         ' key file into the test folder; no test leaves one behind.
+                         If Work IsNot Nothing Then File.Delete(Path.Combine(Work, "Zafm.scd"))
                          Done.Set()
                      End Try
                  End Sub)
@@ -94,6 +97,8 @@ Friend Module Harness
             File.Copy(Path.Combine(App.Path, Name), Path.Combine(Work, Name))
         Next
         App.Path = Work
+        ' The browser stand-in goes where Process.Start finds it: the working folder.
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(Harness).Assembly.Location), "Iexplore.exe"), Path.Combine(Work, "Iexplore.exe"))
         Directory.SetCurrentDirectory(Work)
         StartUnit()
         Set_Defaults()
@@ -210,6 +215,8 @@ Friend Module Dialogs
     Public InputText As String = ""
     Public FileName As String = ""
     Public Printed As Drawing.Printing.PrintDocument
+    Private ReadOnly Answered As New Dictionary(Of Form, Date)
+    Private ReadOnly Clicked As New HashSet(Of Form)
     Private WithEvents Ticker As System.Windows.Forms.Timer
 
     Public Sub Start()
@@ -237,11 +244,20 @@ Friend Module Dialogs
                 Box.DialogResult = Answer
             ElseIf Box.GetType().Name = "DialogForm" Then
                 Dim Owner As Object = Box.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)
-                Seen.Add(Box.Text)
+                If Not Answered.ContainsKey(Box) Then Seen.Add(Box.Text)
                 If TypeOf Owner Is FileDialog Then
-                    ' Typed into the file name box and confirmed, as a user does.
+                    ' Typed into the file name box and confirmed, as a user does; the click runs
+                    ' after this tick, so that a message box it opens is answered in turn.
+                    ' It is given time to settle first; still open long after the click means the
+                    ' name was refused, so it is given up.
+                    If Not Answered.ContainsKey(Box) Then Answered(Box) = Now
+                    Dim Age As Double = (Now - Answered(Box)).TotalSeconds
+                    If Age > 4 Then Box.DialogResult = DialogResult.Cancel
+                    If Age < 0.5 OrElse Clicked.Contains(Box) Then Continue For
+                    Clicked.Add(Box)
                     GetType(FileDialog).GetField("fileNameComboBox", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner).Text = FileName
-                    CType(GetType(FileDialog).GetField("openSaveButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), Button).PerformClick()
+                    Dim Confirm As Button = CType(GetType(FileDialog).GetField("openSaveButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), Button)
+                    Box.BeginInvoke(New Action(AddressOf Confirm.PerformClick))
                 ElseIf TypeOf Owner Is PrintDialog Then
                     ' There is no printer here: the pages go to a preview instead.
                     Printed = CType(Owner, PrintDialog).Document
