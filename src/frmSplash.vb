@@ -42,6 +42,8 @@ Partial Public Class frmSplash
 
     Private Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If LoadZAFM() = False Then
+            ' Without a good key the next window must not open while the message is up.
+            Me.Timer_Next.Enabled = False
             MessageBox.Show("The Main Security Key file has been corrupted or changed, Please re-install the application. The program will now exit.", "Main Security Key is Corrupt", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             ' Closing this form ends the program, as it is the form given to Application.Run.
             Me.Close()

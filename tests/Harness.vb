@@ -212,6 +212,7 @@ Friend Module Dialogs
 
     Public ReadOnly Seen As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    Public Wait As Double
     Public InputText As String = ""
     Public FileName As String = ""
     Public Printed As Drawing.Printing.PrintDocument
@@ -228,6 +229,7 @@ Friend Module Dialogs
         Answer = DialogResult.OK
         InputText = ""
         FileName = ""
+        Wait = 0
         Printed = Nothing
     End Sub
 
@@ -239,6 +241,8 @@ Friend Module Dialogs
         For Each Box As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not Box.Modal OrElse Not Box.Visible Then Continue For
             If Box.GetType().Name = "MessageBoxForm" Then
+                If Not Answered.ContainsKey(Box) Then Answered(Box) = Now
+                If (Now - Answered(Box)).TotalSeconds < Wait Then Continue For
                 Dim Message As String = CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box))
                 Seen.Add(Box.Text & ": " & Message)
                 Box.DialogResult = Answer

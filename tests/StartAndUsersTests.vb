@@ -12,9 +12,12 @@ Public Class StartAndUsersTests
                      Dim Splash As New frmSplash()
                      Assert.Equal(Path.GetDirectoryName(GetType(frmSplash).Assembly.Location), App.Path)
                      Assert.False(File.Exists(Path.Combine(App.Path, "Zafm.scd")))
+                     ' The message stays up longer than the splash's 3 s timer: no window may follow.
+                     Dialogs.Wait = 4
                      Splash.Visible = True
                      WaitFor(Function() Splash.IsDisposed, 10, "the splash to close")
                      Assert.True(Dialogs.Said("Main Security Key is Corrupt"))
+                     Assert.False(Application.OpenForms.OfType(Of frmLogin)().Any(Function(f) f.Visible))
                  Finally
                      App.Path = SavedPath
                      User = SavedUser
