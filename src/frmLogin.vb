@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 ''' <summary>
 ''' The login window that frmSplash shows when the screen is not locked at start. A user of
 ''' CP-Reus.c2k is let in as frmMain.UnLock_Process lets one in, and frmMain is shown.
@@ -53,7 +52,7 @@ Public Class frmLogin
             Me.Visible = False
         Else
             Flag.Bad_PassCNT += 1
-            VB.MsgBox("The User Name and Password are incorrect! Please try again or call the Administrator." & Chr(13) & Chr(13) & "Remember that the User Name and Password as case sensitive!", MsgBoxStyle.Exclamation, "Wrong Password")
+            MsgBox("The User Name and Password are incorrect! Please try again or call the Administrator." & Chr(13) & Chr(13) & "Remember that the User Name and Password as case sensitive!", MsgBoxStyle.Exclamation, "Wrong Password")
             txtPassword.Text = ""
         End If
     End Sub
