@@ -55,8 +55,8 @@ Namespace Global.AxMSCommLib
                         Catch ex As Exception
                             Err.Raise(8002, "AxMSComm", "Invalid Port Number")
                         End Try
-                        Dim Stream As IO.FileStream = Devices(Device)(0)
-                        Dim Reader As New Threading.Thread(Sub() ReadLoop(Stream))
+                        Dim Pair() As IO.FileStream = Devices(Device)
+                        Dim Reader As New Threading.Thread(Sub() ReadLoop(Pair(0), Pair(1)))
                         Reader.IsBackground = True
                         Reader.Start()
                     End If
@@ -91,7 +91,7 @@ Namespace Global.AxMSCommLib
             End Get
         End Property
 
-        Private Shared Sub ReadLoop(ByVal Stream As IO.FileStream)
+        Private Shared Sub ReadLoop(ByVal Stream As IO.FileStream, ByVal Writer As IO.FileStream)
             Dim Buffer(255) As Byte
             Do
                 Dim n As Integer
@@ -102,10 +102,8 @@ Namespace Global.AxMSCommLib
                 End Try
                 If n <= 0 Then Exit Do
                 Dim Owner As AxMSComm
-                Dim Writer As IO.FileStream
                 SyncLock Devices
                     Owner = Owners(Stream)
-                    Writer = Devices.Values.First(Function(Pair) Pair(0) Is Stream)(1)
                 End SyncLock
                 If Owner.Port IsNot Writer Then Continue Do
                 SyncLock Owner.Received

@@ -454,9 +454,13 @@ Module Cal2kUnit
 
     ' A level start with a slow drift, the firing, then a rise of 2.5 degrees that levels off.
     Private Function Temperature() As Double
-        Dim Level As Double = 22.0 + 0.002 * Math.Min(StreamStep, FireStep)
-        If StreamStep <= FireStep Then Return Level
-        Return Level + 2.5 * (1 - Math.Exp(-(Math.Min(StreamStep, EndStep) - FireStep) / 3))
+        If StreamStep <= FireStep Then Return Temperature_At_Fire()
+        Return Temperature_At_Fire() + 2.5 * (1 - Math.Exp(-(Math.Min(StreamStep, EndStep) - FireStep) / 3))
+    End Function
+
+    ' The drifting level, which stays where it was at the firing.
+    Private Function Temperature_At_Fire() As Double
+        Return 22.0 + 0.002 * Math.Min(StreamStep, FireStep)
     End Function
 
     Private Sub Idle()
@@ -478,10 +482,6 @@ Module Cal2kUnit
         PutText(d, 0, String.Join(" ", Values), 114)
         Reply(0, 99, 0, 0, d)
     End Sub
-
-    Private Function Temperature_At_Fire() As Double
-        Return If(StreamStep < FireStep, Temperature(), 22.0 + 0.002 * FireStep)
-    End Function
 
     ' CMD21 with address 0 is the poll; addresses 1 to 5 carry the operator's mass, sample ID,
     ' group ID, lid and calibration run. A field frame too short for its field is ignored.
