@@ -69,7 +69,7 @@ Public Class CaliHeapTests
 
     Private Shared Sub Scroll(ByVal Value As Integer)
         Main.Trackminutes.Value = Value
-        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.Trackminutes, {EventArgs.Empty})
+        Raise(Main.Trackminutes, "OnScroll", EventArgs.Empty)
     End Sub
 
     <Fact>
@@ -157,10 +157,11 @@ Public Class CaliHeapTests
              End Sub)
     End Sub
 
-    Private Shared Sub ReadHeap()
+    ' Read Heap, or Delete Selected, which reads the heap again when its deletes are sent.
+    Private Shared Sub ReadHeap(ByVal Start As Button)
         Idle()
         HeapLoad = 0
-        Main.btnHeapUpload.PerformClick()
+        Start.PerformClick()
         WaitFor(Function() HeapLoad >= 3 AndAlso PState = 0, 15, "the heap")
         Idle()
     End Sub
@@ -176,17 +177,14 @@ Public Class CaliHeapTests
                            "HEAP sid=COAL0002 mass=2.5 status=new",
                            "HEAP sid=COAL0003 mass=3.25 status=inuse")
                  Main.btnSelect5.PerformClick()
-                 ReadHeap()
+                 ReadHeap(Main.btnHeapUpload)
                  Assert.Equal({"COAL0001", "COAL0002", "COAL0003"}, HeapIDs())
                  Dim Item As ListViewItem = Main.ListView1.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = "COAL0003")
                  Assert.Equal("In Use", Item.Text)
                  Assert.Equal("3.25", Item.SubItems(2).Text)
                  Item.Checked = True
                  ClearUnitLog()
-                 HeapLoad = 0
-                 Main.btnHeapDelete.PerformClick()
-                 WaitFor(Function() HeapLoad >= 3 AndAlso PState = 0, 15, "the heap read again")
-                 Idle()
+                 ReadHeap(Main.btnHeapDelete)
                  Assert.True(UnitSaid("CMD3 heap COAL3 deleted"))
                  Assert.Equal({"COAL0001", "COAL0002"}, HeapIDs())
              End Sub)

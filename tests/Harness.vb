@@ -250,10 +250,9 @@ Friend Module Dialogs
                 Dim Owner As Object = Box.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)
                 If Not Answered.ContainsKey(Box) Then Seen.Add(Box.Text)
                 If TypeOf Owner Is FileDialog Then
-                    ' Typed into the file name box and confirmed, as a user does; the click runs
-                    ' after this tick, so that a message box it opens is answered in turn.
-                    ' It is given time to settle first; still open long after the click means the
-                    ' name was refused, so it is given up.
+                    ' Given time to settle, then typed into the file name box and confirmed, as a
+                    ' user does; the click runs after this tick, so that a message box it opens is
+                    ' answered in turn. Still open long after the click, the name was refused.
                     If Not Answered.ContainsKey(Box) Then Answered(Box) = Now
                     Dim Age As Double = (Now - Answered(Box)).TotalSeconds
                     If Age > 4 Then Box.DialogResult = DialogResult.Cancel
@@ -283,20 +282,24 @@ End Module
 
 Friend Module Clicks
 
+    ''' <summary>Raises an event of a control or timer through its protected On... method, as the user or the clock does.</summary>
+    Public Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {Args})
+    End Sub
+
     ''' <summary>A key typed into a control.</summary>
     Public Sub PressKey(ByVal Target As Control, ByVal Key As Char)
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {New KeyPressEventArgs(Key)})
+        Raise(Target, "OnKeyPress", New KeyPressEventArgs(Key))
     End Sub
 
     ''' <summary>Raises a timer's Tick now instead of waiting for its interval.</summary>
     Public Sub Tick(ByVal Timer As System.Windows.Forms.Timer)
-        GetType(System.Windows.Forms.Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Timer, {EventArgs.Empty})
+        Raise(Timer, "OnTick", EventArgs.Empty)
     End Sub
 
     ''' <summary>A link label has no PerformClick: this raises its LinkClicked as a click does.</summary>
     Public Sub ClickLink(ByVal Link As LinkLabel)
-        Dim Raise As Reflection.MethodInfo = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Raise.Invoke(Link, {New LinkLabelLinkClickedEventArgs(Link.Links(0))})
+        Raise(Link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Link.Links(0)))
     End Sub
 
 End Module

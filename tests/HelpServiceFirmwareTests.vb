@@ -1,10 +1,6 @@
 <Collection("Program")>
 Public Class HelpServiceFirmwareTests
 
-    Private Shared Function Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs) As Object
-        Return GetType(Control).GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {Args})
-    End Function
-
     <Fact>
     Public Sub Help_pages_go_to_the_browser_with_their_anchor_and_the_manuals_to_the_pdf_window()
         OnUi(Sub()
