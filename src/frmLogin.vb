@@ -60,4 +60,8 @@ Public Class frmLogin
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Application.Exit()
     End Sub
+
+    Private Sub frmLogin_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
+        Application.Exit()
+    End Sub
 End Class

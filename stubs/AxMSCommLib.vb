@@ -1,6 +1,6 @@
 ' Stand-in for AxMSCommLib.AxMSComm, the MSComm serial port ActiveX control, which cannot be had
 ' here. It does the real serial work on the device itself: CommPort n opens the device named by
-' the environment variable COMn (for example COM1=/work/cal2k-pc, one end of a socat pair), else
+' the environment variable COMn (for example COM1=$PWD/cal2k-pc, one end of a socat pair), else
 ' /dev/ttyS(n-1), set to 9600 baud raw with stty, as a FileStream. A reader thread hands each
 ' chunk it receives to the thread that opened the port and raises OnComm there; RThreshold 0
 ' raises none, and what arrives while the port is closed is dropped. Input returns what has

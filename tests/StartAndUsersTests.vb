@@ -47,20 +47,25 @@ Public Class StartAndUsersTests
                  Dialogs.Clear()
                  Flag.Bad_PassCNT = 0
                  Dim Login As frmLogin = frmLogin.DefInstance
-                 Login.Visible = True
-                 Assert.Equal(LoginFields(2), Login.lblUserName.Text)
-                 Login.txtUserName.Text = "ann"
-                 Login.txtPassword.Text = "wrong"
-                 Login.cmdOK.PerformClick()
-                 Assert.True(Dialogs.Said("Wrong Password"))
-                 Assert.Equal(1, Flag.Bad_PassCNT)
-                 Assert.True(Login.Visible)
-                 Login.txtPassword.Text = "pass1"
-                 Login.cmdOK.PerformClick()
-                 Assert.True(Flag.Normal_User)
-                 Assert.False(Flag.Admin_User)
-                 Assert.False(Login.Visible)
-                 Assert.True(Main.Visible)
+                 Main.Visible = False
+                 Try
+                     Login.Visible = True
+                     Assert.Equal(LoginFields(2), Login.lblUserName.Text)
+                     Login.txtUserName.Text = "ann"
+                     Login.txtPassword.Text = "wrong"
+                     Login.cmdOK.PerformClick()
+                     Assert.True(Dialogs.Said("Wrong Password"))
+                     Assert.Equal(1, Flag.Bad_PassCNT)
+                     Assert.True(Login.Visible)
+                     Login.txtPassword.Text = "pass1"
+                     Login.cmdOK.PerformClick()
+                     Assert.True(Flag.Normal_User)
+                     Assert.False(Flag.Admin_User)
+                     Assert.False(Login.Visible)
+                     Assert.True(Main.Visible)
+                 Finally
+                     Main.Visible = True
+                 End Try
              End Sub)
     End Sub
 
