@@ -48,7 +48,7 @@ Module C2CALB
 
         C2General_old.TQue(C2General_old.TQue(0)) = Val(C2General_old.SUBlock24T(1).Text) 'User 1 ID (8 byte field)
         C2General_old.TQue(0) = C2General_old.TQue(0) + 1
-        C2General_old.TQue(C2General_old.TQue(0)) = (General.Comma_PeriodVal(C2General_old.SUBlock24T(2).Text)) / 256 'User 1 Conc, high byte
+        C2General_old.TQue(C2General_old.TQue(0)) = Int((General.Comma_PeriodVal(C2General_old.SUBlock24T(2).Text)) / 256) 'User 1 Conc, high byte
         C2General_old.TQue(0) = C2General_old.TQue(0) + 1
         ' The low byte is the value And 255. Example: 1000 gives 232 here.
         C2General_old.TQue(C2General_old.TQue(0)) = (General.Comma_PeriodVal(C2General_old.SUBlock24T(2).Text)) And 255 'User 1 Conc, low byte
