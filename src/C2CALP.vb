@@ -75,7 +75,7 @@ Module C2CALP
         DecFloat(General.Comma_PeriodVal(C2General_old.SUBlock4T(4).Text)) 'CP 1
         DecFloat(General.Comma_PeriodVal(C2General_old.SUBlock4T(5).Text)) 'CP 2
 
-        For Cntr = 1 To Len(C2General_old.SUBlock3T(3).Text) 'Place string characters/values
+        For Cntr = 1 To Len(Left(C2General_old.SUBlock3T(3).Text, 8)) 'Place string characters/values
             C2General_old.TQue(C2General_old.TQue(0)) = Asc(GetChar(C2General_old.SUBlock3T(3).Text, Cntr))
             C2General_old.TQue(0) = C2General_old.TQue(0) + 1
         Next Cntr

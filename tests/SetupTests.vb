@@ -73,6 +73,8 @@ Public Class SetupTests
                  Main.btnSelect2.PerformClick()
                  SetFields()
                  Dim Written() As String = Fields()
+                 ' A name longer than its 8-byte field goes out cut, and the fields after it keep their place.
+                 Main.txtSU15.Text = "GID000019"
                  Assert.Equal("4", Main.txtSU38.Text)
                  ClearUnitLog()
                  Main.btnSetupDownload.PerformClick()
