@@ -142,6 +142,7 @@ Partial Module General
             End Select
 
         Catch er As Exception
+            PrintLine(11, "Record read error= " & er.Message & " Data length= " & Len(rx))
         End Try
     End Sub
 
@@ -162,6 +163,7 @@ Partial Module General
         Dim long1 As Short
 
         FileOpen(8, App.Path & "\" & "CP-RHDisplay.c2k", OpenMode.Input)
+        Try
         Do While Not EOF(8)
             ch = LineInput(8)
             long1 = InStr(ch, "Display IN:")
@@ -191,15 +193,17 @@ Partial Module General
                 ' The last field runs to the end of the line.
                 RHDis(cunt, 8) = Val(Mid$(ch, lCI + 1, Len(ch) - lCI))
                 'cut the text at a tab character
-                If InStr(RHDis(cunt, 2), vbTab) > 0 Then RHDis(cunt, 2) = Left$(RHDis(cunt, 2), InStr(RHDis(cunt, 2), vbTab))
-                If InStr(RHDis(cunt, 3), vbTab) > 0 Then RHDis(cunt, 3) = Left$(RHDis(cunt, 3), InStr(RHDis(cunt, 3), vbTab))
+                If InStr(RHDis(cunt, 2), vbTab) > 0 Then RHDis(cunt, 2) = Left$(RHDis(cunt, 2), InStr(RHDis(cunt, 2), vbTab) - 1)
+                If InStr(RHDis(cunt, 3), vbTab) > 0 Then RHDis(cunt, 3) = Left$(RHDis(cunt, 3), InStr(RHDis(cunt, 3), vbTab) - 1)
                 cunt = cunt + 1
             End If
             ' The header is set after parsing, so the "Display IN:" line itself is never read as
             ' data.
             If long1 > 0 Then sou1 = True
         Loop
-        FileClose(8)
+        Finally
+            FileClose(8)
+        End Try
         ' Row 0, column 0 holds the last used index, which is -1 when no rows were read.
         RHDis(0, 0) = (cunt - 1)
         cunt = 0
