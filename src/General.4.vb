@@ -35,6 +35,7 @@ Partial Module General
         ' File number 2 is fixed, so no other file may be open under number 2 while this runs, or
         ' FileOpen raises an exception.
         FileOpen(2, strLangFile, OpenMode.Input)
+        Try
 
         ' A section that has no END line stays open until the end of the file without any error.
         Do While Not EOF(2)
@@ -512,9 +513,11 @@ Partial Module General
                 blnReadLangGlobal = True
             End If
         Loop
-        ' This is reached only when every line was read without an exception. Otherwise file
-        ' number 2 stays open.
+        Finally
+        ' This is reached whether or not an exception was raised while reading, so file number 2
+        ' is always closed.
         FileClose(2)
+        End Try
     End Sub
 
 End Module
