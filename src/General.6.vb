@@ -41,6 +41,7 @@ Partial Module General
 
 
         FileOpen(8, FileList(0, 1), OpenMode.Input)
+        Try
         Do Until EOF(8)
             Line_File_Txt = LineInput(8)
             SB_At = InStr(Line_File_Txt, "@Bomb:")
@@ -147,8 +148,8 @@ Partial Module General
                         SUBlock21ROff(8).Checked = True
                     End If
                 End If
-                If SB_3 > 0 Then SUBlock22T(1).Text = Period_CommaVal(Val(Trim(Mid(Line_File_Txt, SB_3 + 25, Len(Line_File_Txt) - 25))) * 255)
-                If SB_4 > 0 Then SUBlock22T(2).Text = Period_CommaVal(Val(Trim(Mid(Line_File_Txt, SB_4 + 25, Len(Line_File_Txt) - 25))) * 255)
+                If SB_3 > 0 Then SUBlock22T(1).Text = Period_CommaVal(Val(Trim(Mid(Line_File_Txt, SB_3 + 25, Len(Line_File_Txt) - 25))) * 256)
+                If SB_4 > 0 Then SUBlock22T(2).Text = Period_CommaVal(Val(Trim(Mid(Line_File_Txt, SB_4 + 25, Len(Line_File_Txt) - 25))) * 256)
                 If SB_5 > 0 Then SUBlock22T(3).Text = Period_CommaVal(Trim(Mid(Line_File_Txt, SB_5 + 25, Len(Line_File_Txt) - 25)))
                 If SB_8 > 0 Then SUBlock23T(1).Text = Period_CommaVal(Trim(Mid(Line_File_Txt, SB_8 + 25, Len(Line_File_Txt) - 25)))
                 If SB_2 > 0 Then SUBlock24T(1).Text = Period_CommaVal(Trim(Mid(Line_File_Txt, SB_2 + 25, Len(Line_File_Txt) - 25)))
@@ -161,7 +162,9 @@ Partial Module General
             End If
             If SB_At > 0 Then B_Temp = True
         Loop
-        FileClose(8)
+        Finally
+            FileClose(8)
+        End Try
 
     End Sub
 
@@ -173,8 +176,9 @@ Partial Module General
         Stream = New FileStream(App.Path & "\CP-Reus.c2k", FileMode.Open)
         User = CType(SerializeFile.Deserialize(Stream), S_User)
         Stream.Close()
-        Exit Function
+        Return True
 Err_Out:
+        If Stream IsNot Nothing Then Stream.Close()
         Return False
     End Function
     Public Function LoadZAFM() As Boolean
@@ -368,7 +372,7 @@ Err_Out:
         ' No valid c2k numbers have a byte representation of zero, so
         ' a bye representation of zero is treated as a special case of
         ' value zero.
-        dnum = Replace(dnum, ",", ".")
+        dnum = Val(Replace(CStr(dnum), ",", "."))
         Dim DN1 As Integer
         Dim DN2 As Integer
         Dim DN3 As Integer
@@ -481,7 +485,7 @@ WhileLoop1Exit:
     End Function
     Public Function Comma_PeriodVal(ByVal ValS As String) As Single
         If Not CFG.DecPeriod Then
-            Comma_PeriodVal = Replace(ValS, ",", ".")
+            Comma_PeriodVal = Val(Replace(ValS, ",", "."))
             Comma_PeriodVal = Val(Comma_PeriodVal)
         Else
             Comma_PeriodVal = Val(ValS)
