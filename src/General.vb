@@ -82,6 +82,7 @@ Partial Module General
 		
 		FileOpen(TDLoggPort, FN, OpenMode.Input)
 		
+		Try
 		While Not (EOF(TDLoggPort))
 			TLine = LineInput(TDLoggPort)
 			If InStr(TLine, "Data:") > 0 Then
@@ -94,7 +95,7 @@ Partial Module General
 			End If
 			' Each row is a key and then comma-separated values. For example, "12, a, b, c" stores
 			' "a", "b" and "c" in TDPlayBack(Num, 12, 0 to 2).
-			If Reading_Data Then
+			If Reading_Data And InStr(TLine, ",") > 0 Then
 				Zahl_der_Kommas = 0
 				L1 = InStr(TLine, ",")
 				L2 = InStr(L1 + 1, TLine, ",")
@@ -102,7 +103,9 @@ Partial Module General
 				' Row 0 holds the key range: slot 0 keeps the first key read, and slot 1 gets the
 				' last key when END is reached. Either is set only while still zero.
 				If TDPlayBack(Num, 0, 0) = 0 Then TDPlayBack(Num, 0, 0) = CAL2k_temp
+				If L2 = 0 Then L2 = Len(TLine) + 1
 				TDPlayBack(Num, CAL2k_temp, Zahl_der_Kommas) = Trim(Mid(TLine, L1 + 1, L2 - L1 - 1))
+				If L2 <= Len(TLine) Then
 				L1 = L2
 				L2 = InStr(L1 + 1, TLine, ",")
 				
@@ -114,6 +117,7 @@ Partial Module General
 				Loop 
 				Zahl_der_Kommas = Zahl_der_Kommas + 1
 				TDPlayBack(Num, CAL2k_temp, Zahl_der_Kommas) = Trim(Mid(TLine, L1 + 1, Len(TLine) - L1))
+				End If
 			End If
 			If StartData > 0 Then
 				Reading_Data = True
@@ -121,8 +125,10 @@ Partial Module General
 			
 		End While
 		
+		Finally
 		' Close File
 		FileClose(TDLoggPort)
+		End Try
 		
 	End Sub
 	
