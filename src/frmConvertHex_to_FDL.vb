@@ -34,11 +34,11 @@ Public Class frmConvertHex_to_FDL
 			.FilterIndex = 1
 
 			' Show the dialog box.
-			.ShowDialog()
+			Dim dlgResult As System.Windows.Forms.DialogResult = .ShowDialog()
 
 			' If the user selected a file with the dialog, convert it
 			' and show the progress in the label.
-			If .FileName = "" Then
+			If dlgResult <> System.Windows.Forms.DialogResult.OK OrElse .FileName = "" Then
 				Me.Cursor = System.Windows.Forms.Cursors.Arrow
 			Else
 				Call General.GoFWConv_Hew_to_FDL(Me.Label1, Me.cmdClose, OpenFileDialog1.FileName)

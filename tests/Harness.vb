@@ -93,6 +93,8 @@ Friend Module Harness
         Work = Path.Combine(Path.GetTempPath(), "cal2k-tests-" & Process.GetCurrentProcess().Id)
         If Directory.Exists(Work) Then Directory.Delete(Work, True)
         Directory.CreateDirectory(Work)
+        ' A file dialog whose folder is missing opens at the desktop, which Mono's dialog needs to exist.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         For Each Name As String In {"cal2k_Lang.c2k", "CP-RHDisplay.c2k", "CAL2K.sql"}
             File.Copy(Path.Combine(App.Path, Name), Path.Combine(Work, Name))
         Next
