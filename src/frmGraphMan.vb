@@ -25,6 +25,9 @@ Public Class frmGraphMan
     End Sub
 
     Private Sub btnSelect1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelG1.Click
+        GDrawFrame.CreateGraphics.Clear(System.Drawing.Color.White)
+        GDrawFrame.Refresh()
+
         TDrawWhat = 1
         GDrawFrame.Text = TempFields(17)
 
@@ -98,6 +101,7 @@ Public Class frmGraphMan
         COData = 0
 
         frmMain.DefInstance.CommSendPing("Ping-Graph Screen exit")
+        FileClose(16)
 
         TDrawPos = 0
     End Sub
@@ -107,6 +111,7 @@ Public Class frmGraphMan
         Dim year_last As Integer
         Dim NewFileName As String
         Dim FileNumber As String
+        Dim ExtNum As Integer
         Arrange_Screen()
 
         TDActive = True
@@ -127,11 +132,11 @@ Public Class frmGraphMan
 
         NewFileName = Dir(App.Path & "\" & TDFileName_Logg & ".*")
         Do While NewFileName <> ""
-            ' Every file matching RawCal2kTemp.* must end in three digits. The last three
-            ' characters are converted to Integer, so a name such as RawCal2kTemp.txt makes CType
-            ' raise. Only the highest number found is kept, so gaps in the sequence are never
+            ' Files matching RawCal2kTemp.* are expected to end in three digits. A name whose last
+            ' three characters are not an integer, such as RawCal2kTemp.txt, is skipped. Only the
+            ' highest number found is kept, so gaps in the sequence are never
             ' refilled.
-            If year_last < CType(Mid(NewFileName, Len(NewFileName) - 2, 3), Integer) Then
+            If Integer.TryParse(Mid(NewFileName, Len(NewFileName) - 2, 3), ExtNum) AndAlso year_last < ExtNum Then
                 year_last = CType(Mid(NewFileName, Len(NewFileName) - 2, 3), Integer)
             End If
             year_frm = year_frm + 1
@@ -848,6 +853,7 @@ Public Class frmGraphMan
     End Sub
 
     Sub PBPen(ByVal PBGraph As Integer, ByVal PenNum As Integer, ByVal Pos1 As Single, ByVal Val1 As Single, ByVal Pos2 As Single, ByVal Val2 As Single)
+        Dim g As Graphics = GDrawFrame.CreateGraphics
 
         ' Only the checked slot gets the per-sensor colours, and slot 0 is the live run. Every
         ' other slot is drawn in LightSalmon, 2 px wide for the average and 1 px for the rest. For
@@ -859,39 +865,39 @@ Public Class frmGraphMan
                     Dim myPen As New Pen(System.Drawing.Color.Red, 2)
                     ' Lines drawn through CreateGraphics are not kept. Anything that repaints
                     ' FrameDraw, such as Refresh in the button handlers, wipes them.
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
                 Case 1
                     Dim myPen As New Pen(System.Drawing.Color.Plum, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
                 Case 2
                     Dim myPen As New Pen(System.Drawing.Color.RoyalBlue, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
                 Case 3
                     Dim myPen As New Pen(System.Drawing.Color.BlueViolet, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
                 Case 4
                     Dim myPen As New Pen(System.Drawing.Color.Black, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
                 Case 5
                     Dim myPen As New Pen(System.Drawing.Color.Chocolate, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
                 Case 6
                     Dim myPen As New Pen(System.Drawing.Color.DarkGreen, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
                 Case 7
                     Dim myPen As New Pen(System.Drawing.Color.Orange, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
                 Case 8
                     Dim myPen As New Pen(System.Drawing.Color.Olive, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
                     myPen.Dispose()
             End Select
 
@@ -900,18 +906,19 @@ Public Class frmGraphMan
 
             If PenNum = 0 Then ' <<=====Average Graph
                 Dim myPen As New Pen(System.Drawing.Color.LightSalmon, 2)
-                GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
 
                 myPen.Dispose()
             Else
                 Dim myPen As New Pen(System.Drawing.Color.LightSalmon, 1)
-                GDrawFrame.CreateGraphics.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
+                g.DrawLine(myPen, Pos1, Val1, Pos2, Val2)
 
                 myPen.Dispose()
             End If
 
 
         End If
+        g.Dispose()
     End Sub
     Sub DrawStatus()
         Dim Status As Integer
