@@ -30,8 +30,8 @@ Public Class frmLoadCali
         ' Reading stops at the first end-marker line, and only values seen before it count.
         Do While Not EOF(TDLoggPort)
             Dim Line_Input As String = LineInput(TDLoggPort)
-            E = InStr(TDLoggPort, Line_Input, "END of Calibration Curve", CompareMethod.Binary)
-            S = InStr(TDLoggPort, Line_Input, "VesselNum:", CompareMethod.Binary)
+            E = InStr(1, Line_Input, "END of Calibration Curve", CompareMethod.Binary)
+            S = InStr(1, Line_Input, "VesselNum:", CompareMethod.Binary)
             ' The offset is the tag length, so "VesselNum:3" gives S = 1 and the value starts at
             ' 11, yielding "3". A later VesselNum line overwrites an earlier one.
             If S > 0 Then Ves_num = Mid(Line_Input, S + 10, Len(Line_Input) - 10)
@@ -42,12 +42,11 @@ Public Class frmLoadCali
                     IsThisVessel = False
 
                 End If
-                IsThisVessel = True
                 FileClose(TDLoggPort)
                 Return IsThisVessel
             End If
         Loop
-        FileClose(1)
+        FileClose(TDLoggPort)
         ' Reached only when no line holds the end marker, so such a file returns False and is left
         ' out of the list.
         Return IsThisVessel
@@ -165,7 +164,7 @@ Public Class frmLoadCali
 
             ' Load and Delete stay enabled only when a destination slot is also chosen.
             For X = 0 To 9
-                If CaliLoadRad(X) Then
+                If CaliLoadRad(X) And SomethingIsOn Then
                     btnLoad.Enabled = True
                     btnDelete.Enabled = True
                     Exit For
@@ -420,7 +419,7 @@ Public Class frmLoadCali
                              ByVal hlpevent As System.Windows.Forms.HelpEventArgs) _
                              Handles MyBase.HelpRequested, GroupBox1.HelpRequested, _
                              btnLoad.HelpRequested, GroupBox2.HelpRequested, btnDelete.HelpRequested, _
-                             radCaliSave0.HelpRequested, radCaliSave1.HelpRequested, _
+                             radCaliSave0.HelpRequested, radCaliSave1.HelpRequested, radCaliSave2.HelpRequested, _
                              radCaliSave3.HelpRequested, radCaliSave4.HelpRequested, _
                              radCaliSave5.HelpRequested, radCaliSave6.HelpRequested, radCaliSave7.HelpRequested, _
                              radCaliSave8.HelpRequested, radCaliSave9.HelpRequested, btnCancel.HelpRequested, _

@@ -12,8 +12,8 @@ Public Class CaliHeapTests
     End Function
 
     ' A Cal2k_Cali file as Save_Cali writes one: header tags, Data:, 224 values, END line.
-    Private Shared Sub WriteCali(ByVal Name As String, ByVal Sid As String, ByVal SidNum As Integer, ByVal CV As Double, ByVal Factor As Double, ByVal First As Double)
-        Dim Lines As New List(Of String) From {"CAL2K Calibration Curve", "FileName:" & Name, "VesselNum:1", "Date Created:01/01/2025", "Date Saved:2025/3/14", "Cal2kNum:1", "SID:" & Sid, "", "Data:"}
+    Private Shared Sub WriteCali(ByVal Name As String, ByVal Sid As String, ByVal SidNum As Integer, ByVal CV As Double, ByVal Factor As Double, ByVal First As Double, Optional ByVal Vessel As Integer = 1)
+        Dim Lines As New List(Of String) From {"CAL2K Calibration Curve", "FileName:" & Name, "VesselNum:" & Vessel, "Date Created:01/01/2025", "Date Saved:2025/3/14", "Cal2kNum:1", "SID:" & Sid, "", "Data:"}
         Lines.AddRange({"3", "12", "14", CStr(3 * 16 + 9), "9", "5"})
         Lines.AddRange(Sid.Select(Function(c) CStr(AscW(c))))
         Lines.AddRange({CStr(SidNum \ 256), CStr(SidNum Mod 256)})
@@ -145,7 +145,11 @@ Public Class CaliHeapTests
                  Dim Lines() As String = File.ReadAllLines(Saved)
                  Assert.Contains("SID:BENZ0002", Lines)
                  Assert.Equal("END of Calibration Curve", Lines.Last())
+                 ' A curve of another vessel is not offered.
+                 WriteCali("Cal2k_Cali.005", "BENZ", 5, 10000, 1, 1000, 2)
                  Dim Form As frmLoadCali = Picker()
+                 Assert.DoesNotContain("Cal2k_Cali.005", Form.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+                 File.Delete(Path.Combine(Work, "Cal2k_Cali.005"))
                  Form.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Cal2k_Cali.004").Selected = True
                  Form.radCaliSave9.PerformClick()
                  Dialogs.Clear()
