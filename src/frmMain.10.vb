@@ -376,6 +376,7 @@ L0: 'This is the error catch incase something goes outside the Comm CAL2k nest o
 					Record_to_DB = False
 				End Try
 		End Select
+		conn.Close()
 	End Function
 
 
@@ -419,7 +420,7 @@ L0: 'This is the error catch incase something goes outside the Comm CAL2k nest o
 		Exit Sub
 L0: 'This is the error catch incase the Port is not available
 		' Errors 8001 to 8021 show a message and set comm_stop to 99. Any other error resumes at
-		' the statement that raised it.
+		' the statement after the one that raised it.
 		If Err.Number > 8000 And Err.Number < 8022 Then
 			Dim Reply As Short
 			Select Case Err.Number 'This determins which com error message will be displayed
@@ -449,7 +450,7 @@ L0: 'This is the error catch incase the Port is not available
 					comm_stop = 99 'Final Answer
 			End Select
 		Else
-			Resume 'Resume back to where it was after the error condition was cured or bypassed.
+			Resume Next 'Resume at the statement after the one that raised the error.
 		End If
 	End Sub
 End Class 'CAL2K_MAIN_FORM
