@@ -83,7 +83,8 @@ Partial Friend Class frmMain
         FileClose(15)
 
         FileOpen(15, GetPath() & "\CP2000FP.FP", OpenMode.Binary)
-        FPVal = LineInput(15)
+        FPVal = Space(4)
+        FileGet(15, FPVal, 1)
         FileClose(15)
 
         INT_to_FP = FPVal
@@ -96,7 +97,7 @@ Partial Friend Class frmMain
         c2Txt = Mid(MicFP, 4, 1)
         c2Txt = c2Txt + Mid(MicFP, 3, 1)
         If Asc(Mid(MicFP, 2, 1)) > 127 Then
-            c2Txt = c2Txt + Chr(255)
+            c2Txt = c2Txt + Mid(MicFP, 2, 1)
         Else
             c2Txt = c2Txt + Chr(Asc(Mid(MicFP, 2, 1)) + 128)
         End If
@@ -105,7 +106,7 @@ Partial Friend Class frmMain
         Else
             ' Halving the exponent drops its lowest bit, and FPeven records whether that bit was
             ' zero.
-            c2Txt = c2Txt + Chr(Fix(Asc(Mid(MicFP, 1, 1)) / 2))
+            c2Txt = c2Txt + Chr(CInt(Fix(Asc(Mid(MicFP, 1, 1)) / 2)) Or (Asc(Mid(MicFP, 2, 1)) And 128))
         End If
         If (Asc(Mid(MicFP, 1, 1)) And 1) = 0 Then
             FPeven = 1
@@ -122,10 +123,10 @@ Partial Friend Class frmMain
 
         Dim c2Txt As String
 
-        c2Txt = c2Txt + Mid(c2Txt, 4, 1)
-        c2Txt = c2Txt + Mid(c2Txt, 3, 1)
-        c2Txt = c2Txt + Mid(c2Txt, 2, 1)
-        c2Txt = Chr(Asc(Mid(c2Txt, 1, 1)) - 2)
+        c2Txt = c2Txt + Mid(PCFP, 4, 1)
+        c2Txt = c2Txt + Mid(PCFP, 3, 1)
+        c2Txt = c2Txt + Mid(PCFP, 2, 1)
+        c2Txt = c2Txt + Chr(Asc(Mid(PCFP, 1, 1)) - 2)
 
         FPPC_to_Mic = c2Txt
 
@@ -211,6 +212,22 @@ Partial Friend Class frmMain
                             rxQueStarted = False ' a message is already packed
                             rxQueChecked = 3
                             Call CommDo()
+                        Else
+                            DataLocation = Asc(Mid(rxQue, 3, 1))
+                            DataLenght = Asc(Mid(rxQue, 6, 1))
+                            Select Case DataLocation
+                                Case 1 To 32, 99
+                                    rxQueChecked = 2
+                            End Select
+                            If Len(rxQue) > DataLenght + 7 Then
+                                If Asc(Mid(rxQue, DataLenght + 8, 1)) = 13 And rxQueChecked = 2 Then
+                                    rx = rxQue
+                                    rxQueStarted = False
+                                    rxQueChecked = 3
+                                    Comm_Wait_RX.Enabled = False
+                                    Call CommDo()
+                                End If
+                            End If
                         End If
                 End Select
             Case False
