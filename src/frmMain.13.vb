@@ -234,15 +234,15 @@ Partial Friend Class frmMain
                     End If
 
                     C2General_old.SUBlock24t(1).Text = ""
-                    ' Byte 15 is tested for exact values only, so a byte with two flags set, such
-                    ' as 3, leaves the text empty. Any flag other than 1 is added with a leading "
+                    ' Byte 15 is tested bit by bit, so a byte with two flags set, such as 3, shows
+                    ' both. Any flag other than 1 is added with a leading "
                     ' - ".
-                    If Asc(Mid(C2General_old.rx, 15, 1)) = 1 Then C2General_old.SUBlock24t(1).Text = "CAL"
-                    If Asc(Mid(C2General_old.rx, 15, 1)) = 2 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - FLT"
-                    If Asc(Mid(C2General_old.rx, 15, 1)) = 4 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - NRE"
-                    If Asc(Mid(C2General_old.rx, 15, 1)) = 8 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - REC"
-                    If Asc(Mid(C2General_old.rx, 15, 1)) = 16 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - MAS"
-                    If Asc(Mid(C2General_old.rx, 15, 1)) = 32 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - EXP"
+                    If (Asc(Mid(C2General_old.rx, 15, 1)) And 1) = 1 Then C2General_old.SUBlock24t(1).Text = "CAL"
+                    If (Asc(Mid(C2General_old.rx, 15, 1)) And 2) = 2 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - FLT"
+                    If (Asc(Mid(C2General_old.rx, 15, 1)) And 4) = 4 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - NRE"
+                    If (Asc(Mid(C2General_old.rx, 15, 1)) And 8) = 8 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - REC"
+                    If (Asc(Mid(C2General_old.rx, 15, 1)) And 16) = 16 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - MAS"
+                    If (Asc(Mid(C2General_old.rx, 15, 1)) And 32) = 32 Then C2General_old.SUBlock24t(1).Text = C2General_old.SUBlock24t(1).Text & " - EXP"
 
 
 
@@ -271,7 +271,7 @@ Partial Friend Class frmMain
 
                 End If
             Case 17
-                For shNum0 = 1 To (Len(C2General_old.rx) And 127)
+                For shNum0 = 1 To Len(C2General_old.rx)
                     lblDownLoad.Text = lblDownLoad.Text & Hex(Fix(Asc(Mid(C2General_old.rx, shNum0, 1)) / 16))
                     lblDownLoad.Text = lblDownLoad.Text & Hex((Asc(Mid(C2General_old.rx, shNum0, 1))) And 15)
                     lblDownLoad.Text = lblDownLoad.Text & " "
@@ -459,7 +459,7 @@ Partial Friend Class frmMain
                     ' label index 2 and number 1.
                     C2General_old.Op.CaliDetails = Asc(Mid(C2General_old.rx, 33, 6))
 
-                    md18PID4 = Fix(C2General_old.Op.CaliDetails) / 16
+                    md18PID4 = Fix(C2General_old.Op.CaliDetails / 16)
                     ' CaliNum must be taken from the raw byte before CaliDetails is replaced by
                     ' label text below. Values without a matching label stay numeric.
                     C2General_old.Op.CaliNum = CStr(C2General_old.Op.CaliDetails And 15)
