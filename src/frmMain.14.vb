@@ -33,6 +33,7 @@ Partial Friend Class frmMain
         ' skipped for the minimum but not for the maximum.
         If TDrawPos = 0 Then
             TDrawMin = T0 : TDrawMax = T0
+            TDEnergyMin = Btu_to_Other(T9) : TDEnergyMax = Btu_to_Other(T9)
             lblTDrift.Text = ""
 
             If TDrawMin > T1 And T1 <> 0 Then TDrawMin = T1
@@ -150,7 +151,9 @@ Partial Friend Class frmMain
 		TDrawPos = 0
 		TDrawWhat = 1
 		GDrawFrame.Text = TempFields(17)
-		GDrawFrame.CreateGraphics.Clear(System.Drawing.Color.White)
+		Using g As System.Drawing.Graphics = GDrawFrame.CreateGraphics
+			g.Clear(System.Drawing.Color.White)
+		End Using
 		GDrawFrame.Refresh()
 		
 		Dim i As Integer
