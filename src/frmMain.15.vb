@@ -222,7 +222,9 @@ Partial Friend Class frmMain
         ' Anything drawn through CreateGraphics is not kept by the control, so any repaint wipes
         ' it. That is why the frame is cleared and refreshed before any line is drawn, and why
         ' every call redraws the whole graph rather than adding one segment.
-        C2General_old.GDrawFrame.CreateGraphics.Clear(Color.White)
+        Dim gClr As Graphics = C2General_old.GDrawFrame.CreateGraphics()
+        gClr.Clear(Color.White)
+        gClr.Dispose()
         C2General_old.GDrawFrame.Refresh()
         DrawStoreData(pos)
         ' Whatever is drawn last ends up on top. With the live run selected (button 0), playbacks
@@ -251,10 +253,10 @@ Partial Friend Class frmMain
         End If
         Exit Sub
 ErrorCode:
-        ' Error 91 (object variable not set) re-runs the statement that failed. Any other error
+        ' Error 91 (object variable not set) skips the statement that failed. Any other error
         ' ends the sub with the rest of the drawing and the position step skipped. Errors in the
         ' label-colour lines above the handler are not caught here.
-        If Err.Number = 91 Then Resume
+        If Err.Number = 91 Then Resume Next
     End Sub
     ''' <summary>
     ''' Draws every loaded playback run, holding back the checked one and drawing it last so it sits
@@ -356,57 +358,59 @@ ErrorCode:
     ''' PenNum outside 0 to 8 draws nothing.
     ''' </summary>
     Public Sub DrawPen(ByVal PBGraph As Integer, ByVal PenNum As Integer, ByVal Pos1 As Single, ByVal Val1 As Single, ByVal Pos2 As Single, ByVal Val2 As Single)
+        Dim g As Graphics = C2General_old.GDrawFrame.CreateGraphics()
         If C2General_old.radTDPlayB(PBGraph).Checked = True Or C2General_old.radTDPlayB(PBGraph).Visible = False Then
             Select Case PenNum
                 Case 0
                     Dim myPenRed As New Pen(Color.Red, 2)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenRed, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenRed, Pos1, Val1, Pos2, Val2)
                     myPenRed.Dispose()    ' Releases the resources used by the Pen
                 Case 1
                     Dim myPenPLUM As New Pen(Color.Plum, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenPLUM, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenPLUM, Pos1, Val1, Pos2, Val2)
                     myPenPLUM.Dispose()    ' Releases the resources used by the Pen
                 Case 2
                     Dim myPenRD As New Pen(Color.RoyalBlue, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenRD, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenRD, Pos1, Val1, Pos2, Val2)
                     myPenRD.Dispose()    ' Releases the resources used by the Pen
                 Case 3
                     Dim myPenBV As New Pen(Color.BlueViolet, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenBV, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenBV, Pos1, Val1, Pos2, Val2)
                     myPenBV.Dispose()    ' Releases the resources used by the Pen
                 Case 4
                     Dim myPenBlk As New Pen(Color.Black, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenBlk, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenBlk, Pos1, Val1, Pos2, Val2)
                     myPenBlk.Dispose()    ' Releases the resources used by the Pen
                 Case 5
                     Dim myPenCH As New Pen(Color.Chocolate, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenCH, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenCH, Pos1, Val1, Pos2, Val2)
                     myPenCH.Dispose()    ' Releases the resources used by the Pen
                 Case 6
                     Dim myPenDG As New Pen(Color.DarkGreen, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenDG, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenDG, Pos1, Val1, Pos2, Val2)
                     myPenDG.Dispose()    ' Releases the resources used by the Pen
                 Case 7
                     Dim myPenOr As New Pen(Color.Orange, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenOr, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenOr, Pos1, Val1, Pos2, Val2)
                     myPenOr.Dispose()    ' Releases the resources used by the Pen
                 Case 8
                     Dim myPenOl As New Pen(Color.Olive, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenOl, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenOl, Pos1, Val1, Pos2, Val2)
                     myPenOl.Dispose()    ' Releases the resources used by the Pen
             End Select
         Else
             Select Case PenNum
                 Case 0
                     Dim myPenRed As New Pen(Color.LightSalmon, 2)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenRed, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenRed, Pos1, Val1, Pos2, Val2)
                     myPenRed.Dispose()    ' Releases the resources used by the Pen
                 Case Else
                     Dim myPenRed As New Pen(Color.LightSalmon, 1)
-                    C2General_old.GDrawFrame.CreateGraphics().DrawLine(myPenRed, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(myPenRed, Pos1, Val1, Pos2, Val2)
                     myPenRed.Dispose()    ' Releases the resources used by the Pen
             End Select
         End If
+        g.Dispose()
 
     End Sub
 #End Region
