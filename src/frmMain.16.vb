@@ -103,7 +103,7 @@ Partial Friend Class frmMain
 
         Exit Sub
 OuttaHere:
-        Resume
+        Resume Next
     End Sub
 
 
@@ -232,12 +232,16 @@ OuttaHere:
         'Computes the difference between the Min and The Max
 
         Dim Cali_Low, Cali_High As Double
+        Dim Cali_Seeded As Boolean
         For n As Short = 0 To 9
             If CaliOpt(n) Then
-                ' Each bound is seeded from the current ticked reading while it still equals 0.
+                ' Both bounds are seeded from the first ticked reading.
                 ' After that it only moves outward.
-                If Cali_Low = 0 Then Cali_Low = Val(CaliData(n).Text)
-                If Cali_High = 0 Then Cali_High = Val(CaliData(n).Text)
+                If Not Cali_Seeded Then
+                    Cali_Low = Val(CaliData(n).Text)
+                    Cali_High = Val(CaliData(n).Text)
+                    Cali_Seeded = True
+                End If
                 If Cali_Low > Val(CaliData(n).Text) Then Cali_Low = Val(CaliData(n).Text)
                 If Cali_High < Val(CaliData(n).Text) Then Cali_High = Val(CaliData(n).Text)
             End If
