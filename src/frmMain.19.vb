@@ -291,7 +291,7 @@ Partial Friend Class frmMain
             md13Date = CaliDate(befcal).Text
             md13SampleID = CaliSID(befcal).Text
             Call CaliSaveFileDo()
-        Else
+        ElseIf cnt < 6 Then
             For cnt = 0 To 9
                 If CaliSaveRad(cnt) = True Then
                     befcal = cnt
@@ -461,7 +461,7 @@ Partial Friend Class frmMain
             cnt2 = 0#
             For ind = 0 To 9
                 If CaliOpt(ind) = True Then
-                    cnt2 = cnt2 + Val(CaliCurve(ind, cnt))
+                    cnt2 = cnt2 + Comma_PeriodVal(CaliCurve(ind, cnt))
                 End If
             Next
             Call DecFloat(Comma_PeriodVal(CStr(cnt2 / CaliOpt_CNT)))

@@ -98,6 +98,13 @@ Public Class CaliHeapTests
     Public Sub Derived_curves_are_written_to_their_slots()
         OnUi(Sub()
                  ThreeCurves()
+                 ' Save with none of its options chosen sends nothing to the vessel.
+                 For Each Opt As RadioButton In {Main.radCali1, Main.radCali2, Main.radCali3, Main.radCali4, Main.radCali5}
+                     Opt.Checked = False
+                 Next
+                 Main.radCaliSave5.PerformClick()
+                 Main.btnCaliSave.PerformClick()
+                 Assert.Equal(0, CInt(PState))
                  Main.chkCali0.Checked = True
                  Main.chkCali2.Checked = True
                  Assert.True(Main.radCali1.Checked)
