@@ -48,6 +48,7 @@ Partial Friend Class frmMain
     Me.OleDbUpdateCommand1.Connection = Me.DbCon
     Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Ambient_Temp", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, False, CType(7, Byte), CType(0, Byte), "Ambient Temp", System.Data.DataRowVersion.Current, Nothing))
     Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Bomb_Number", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(10, Byte), CType(0, Byte), "Bomb Number", System.Data.DataRowVersion.Current, Nothing))
+    Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Cal2k_Number", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(10, Byte), CType(0, Byte), "Cal2k Number", System.Data.DataRowVersion.Current, Nothing))
     Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Calibration_Curve", System.Data.OleDb.OleDbType.VarWChar, 50, "Calibration Curve"))
     Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Correction_1", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, False, CType(7, Byte), CType(0, Byte), "Correction 1", System.Data.DataRowVersion.Current, Nothing))
     Me.OleDbUpdateCommand1.Parameters.Add(New System.Data.OleDb.OleDbParameter("Correction_2", System.Data.OleDb.OleDbType.[Single], 0, System.Data.ParameterDirection.Input, False, CType(7, Byte), CType(0, Byte), "Correction 2", System.Data.DataRowVersion.Current, Nothing))
@@ -118,7 +119,7 @@ Partial Friend Class frmMain
     ", [Firing Temp], GID, Hours, ID, [Initial Drift], [Initial Time], Mass, Minutes," & _
     " Month, Result, [Result Status], [Sample ID], Spike, [Time], UserID, Year FROM [R" & _
     "esult History]"
-    Me.DbSelectRH.CommandType = System.Data.CommandType.TableDirect
+    Me.DbSelectRH.CommandType = System.Data.CommandType.Text
     '
     'DbUpdateRH
     '
