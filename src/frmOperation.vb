@@ -16,6 +16,7 @@ Public Class frmOperation
     ''' The stage last applied by Arrange_Screen. It is 0 until the first poll.
     ''' </summary>
     Dim Stepp As Integer
+    Dim CaliDone As Boolean
 
     ''' <summary>
     ''' Val is the stage from Ops_Status, 1 to 5. Stage 1 shows the edit boxes. Stages 2, 4 and 5
@@ -127,7 +128,7 @@ Public Class frmOperation
                 lblStep5.Font = New Font("Arial", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             Case 3
                 lblStep1.Enabled = False
-                lblStep2.Font = New Font("Arial", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+                lblStep1.Font = New Font("Arial", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 lblStep2.Enabled = False
                 lblStep2.Font = New Font("Arial", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 lblStep3.Enabled = True
@@ -483,6 +484,7 @@ Public Class frmOperation
             Case 1
                 lblTitle.Text = "Operation - Setup"
                 btnOpenClosed.Enabled = True
+                CaliDone = False
                 lblCVIn.BackColor = Color.White
             Case 2
                 lblTitle.Text = "Operation - Initial"
@@ -498,6 +500,7 @@ Public Class frmOperation
                 If chkCaliRun.Checked Then
                     chkCaliRun.Checked = False
                     lblMessageIn.Text = "CALIBRATION DONE"
+                    CaliDone = True
                 End If
                 lblCVIn.BackColor = Color.LawnGreen
         End Select
@@ -509,9 +512,12 @@ Public Class frmOperation
             Arrange_Screen(Stepp)
         End If
 
-        ' The message line is rebuilt from scratch every tick from the status flags below. Each
-        ' flag appends its own text.
+        ' The message line is rebuilt from scratch every tick from the calibration-done state and
+        ' the status flags below. Each flag appends its own text.
         lblMessageIn.Text = ""
+        If CaliDone And Ops_Status() = 5 Then
+            lblMessageIn.Text = "CALIBRATION DONE "
+        End If
 
         If OP_Bomb_Fault() Then
             lblMessageIn.Text = lblMessageIn.Text & "Vessel Missing "
@@ -1047,6 +1053,7 @@ Public Class frmOperation
     Public Sub PBPen(ByVal PBGraph As Integer, ByVal PenNum As Integer, ByVal Pos1 As Single, ByVal Val1 As Single, ByVal Pos2 As Single, ByVal Val2 As Single)
         Dim penred As System.Drawing.Pen, penpurp, penblue, penviolet, penblack, penbrown, pendarkgreen, pengr As System.Drawing.Pen
         Dim penwhite, penred3 As System.Drawing.Pen
+        Dim g As System.Drawing.Graphics = GDrawFrame.CreateGraphics
         ' The checked graph gets one colour per series. Every other graph is drawn in LightSalmon,
         ' 2 px for series 0 and 1 px otherwise. Lines go straight onto the frame, so any repaint
         ' or Refresh of the frame erases them.
@@ -1054,53 +1061,54 @@ Public Class frmOperation
             Select Case PenNum
                 Case 0
                     penred = New Pen(Color.Red, 2)
-                    GDrawFrame.CreateGraphics.DrawLine(penred, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(penred, Pos1, Val1, Pos2, Val2)
                     penred.Dispose()
                 Case 1
                     penpurp = New Pen(Color.Plum, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(penpurp, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(penpurp, Pos1, Val1, Pos2, Val2)
                     penpurp.Dispose()
                 Case 2
                     penblue = New Pen(Color.RoyalBlue, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(penblue, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(penblue, Pos1, Val1, Pos2, Val2)
                     penblue.Dispose()
                 Case 3
                     penviolet = New Pen(Color.BlueViolet, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(penviolet, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(penviolet, Pos1, Val1, Pos2, Val2)
                     penviolet.Dispose()
                 Case 4
                     penblack = New Pen(Color.Black, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(penblack, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(penblack, Pos1, Val1, Pos2, Val2)
                     penblack.Dispose()
                 Case 5
                     penbrown = New Pen(Color.Chocolate, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(penbrown, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(penbrown, Pos1, Val1, Pos2, Val2)
                     penbrown.Dispose()
                 Case 6
                     pendarkgreen = New Pen(Color.DarkGreen, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(pendarkgreen, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(pendarkgreen, Pos1, Val1, Pos2, Val2)
                     pendarkgreen.Dispose()
                 Case 7
                     pengr = New Pen(Color.Orange, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(pengr, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(pengr, Pos1, Val1, Pos2, Val2)
                     pengr.Dispose()
                 Case 8
                     penwhite = New Pen(Color.Olive, 1)
-                    GDrawFrame.CreateGraphics.DrawLine(penwhite, Pos1, Val1, Pos2, Val2)
+                    g.DrawLine(penwhite, Pos1, Val1, Pos2, Val2)
                     penwhite.Dispose()
             End Select
         Else
             If PenNum = 0 Then
                 penred3 = New Pen(Color.LightSalmon, 2)
-                GDrawFrame.CreateGraphics.DrawLine(penred3, Pos1, Val1, Pos2, Val2)
+                g.DrawLine(penred3, Pos1, Val1, Pos2, Val2)
                 penred3.Dispose()
             Else
                 penred3 = New Pen(Color.LightSalmon, 1)
-                GDrawFrame.CreateGraphics.DrawLine(penred3, Pos1, Val1, Pos2, Val2)
+                g.DrawLine(penred3, Pos1, Val1, Pos2, Val2)
                 penred3.Dispose()
             End If
 
         End If
+        g.Dispose()
 
     End Sub
     Public Sub DrawStatus()
