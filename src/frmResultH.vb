@@ -100,7 +100,7 @@ Friend Class frmResultH
 			' This cuts exactly one character, which removes the trailing separator only when
 			' Comma_Sep is one character long. Data rows written in List_Results keep their
 			' trailing separator.
-			ExHeader = Strings.Left(ExHeader, Len(ExHeader) - 1)
+			If Len(ExHeader) > 0 Then ExHeader = Strings.Left(ExHeader, Len(ExHeader) - 1)
 			PrintLine(8, ExHeader)
 		End If
 		' Ends the report's title row.
@@ -198,6 +198,7 @@ Friend Class frmResultH
         ConnectString = "Provider=Microsoft.Jet.OLEDB.4.0;Password=''; User ID=Admin;  Data Source=" & App.Path & "\CAL2K.mdb;  Mode=Share Deny None;  Extended Properties='';  Jet OLEDB:System database=''; Jet OLEDB:Registry Path=''; Jet OLEDB:Database Password=''; Jet OLEDB:Engine Type=5; Jet OLEDB:Database Locking Mode=1; Jet OLEDB:Global Partial Bulk Ops=2; Jet OLEDB:Global Bulk Transactions=1; Jet OLEDB:New Database Password=''; Jet OLEDB:Create System Database=False; Jet OLEDB:Encrypt Database=False; Jet OLEDB:Don't Copy Locale on Compact=False; Jet OLEDB:Compact Without Replica Repair=False; Jet OLEDB:SFP=False"
 
         PrivateConn.ConnectionString = ConnectString
+        Try
         PrivateConn.Open()
         PrivateCommand.Connection = PrivateConn
         PrivateCommand.CommandText = SelectSQL()
@@ -302,7 +303,7 @@ Friend Class frmResultH
                             Case 8    'Result Status
                                 If Q = 0 Then
                                     With ListView1
-                                        ListItem = .Items.Add(MyRow(PrivateRows.Columns("result status")))
+                                        ListItem = .Items.Add(Dis_RHRS(Val(MyRow(PrivateRows.Columns("result status")))))
                                         Q = 1
                                     End With
                                 Else
@@ -666,8 +667,10 @@ Friend Class frmResultH
         Next MyRow
         PrivateRows = Nothing
 
+        Finally
         PrivateConn.Close()
         PrivateConn.Dispose()
+        End Try
 
 		PrintLine(12, " ")
 		PrintLine(12, "End of Cal2k data")
@@ -763,11 +766,14 @@ Friend Class frmResultH
             ' to 8. The flag is cleared afterwards so later refreshes leave file 8 alone.
             FileOpen(8, FileName, OpenMode.Output, OpenAccess.Default)
             Export_File = True
+            Try
             ' Exporting also reloads the list and rewrites the print report from the same query.
             Call List_Results()
             PrintLine(8, "End of Cal2k Export Data")
+            Finally
             FileClose(8)
             Export_File = False
+            End Try
         Else : Exit Sub
         End If
 
@@ -862,6 +868,7 @@ Friend Class frmResultH
 
             PrivateConn.Close()
             PrivateConn.Dispose()
+            List_Results()
 
         End If
         

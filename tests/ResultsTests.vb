@@ -156,6 +156,7 @@ Public Class ResultsTests
                  frmResultH.DefInstance.btnClear.PerformClick()
                  Assert.Equal(0, Query("SELECT * FROM [Result History]").Rows.Count)
                  Assert.Equal(0, Query("SELECT * FROM [Parameter Change]").Rows.Count)
+                 Assert.Equal(0, frmResultH.DefInstance.ListView1.Items.Count)
                  frmResultH.DefInstance.Close()
              End Sub)
     End Sub
