@@ -119,7 +119,7 @@ Public Class frmSecMan
         Dim Open_file As New OpenFileDialog
         Dim ret As Integer
 
-        If User.Last_Dir_Used = "" Then
+        If User.Last_Dir_Used_Admin = "" Then
             FolderBrowserDialog1.SelectedPath = App.DataFiles_Admin
         Else
             FolderBrowserDialog1.SelectedPath = User.Last_Dir_Used_Admin
@@ -199,6 +199,11 @@ Public Class frmSecMan
 
 
                 ' All information entered correctly put new data into array and lists
+
+                If .ComboSelect.SelectedIndex < 0 Then
+                    MsgBox("Please select the user to edit from the list.", MsgBoxStyle.Exclamation, "No User Selected")
+                    Exit Sub
+                End If
 
                 User.info(User.Last_Selected_User, 1) = .txtName.Text
                 User.info(User.Last_Selected_User, 2) = .txtSurname.Text
@@ -393,6 +398,10 @@ Public Class frmSecMan
         For i = 1 To 7
             User.Calo_to_check(i) = Clist.GetItemChecked(i - 1)
         Next i
+    End Sub
+
+    Private Sub chkLCal2k_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles chkLCal2k.ItemCheck
+        User.Calo_to_check(e.Index + 1) = (e.NewValue = CheckState.Checked)
     End Sub
 
     Private Sub frmSecMan_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
