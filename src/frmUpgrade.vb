@@ -180,7 +180,7 @@ Public Class frmUpgrade
             If LoadResult = Windows.Forms.DialogResult.Yes Then
 
                 Kill(App.Path & "\FW\" & MapList(0, 1))
-                PrintLine(12, "Upgrade-btnDelete The upgrade file" & MapList(0, 1) & ", has been DELETED!")
+                PrintLine(11, "Upgrade-btnDelete The upgrade file" & MapList(0, 1) & ", has been DELETED!")
 
                 FDL_CNT = 0
 
@@ -195,6 +195,7 @@ Public Class frmUpgrade
             End If
 
         Catch
+            MessageBox.Show("The upgrade file could not be deleted.", "Delete Failed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
 
         Finally
             ' The list is rebuilt even on No or on a failed delete. After a delete, Wait_Timer
@@ -212,6 +213,7 @@ Public Class frmUpgrade
         Try
             If btnStart.Enabled = False Then Exit Sub
             DL_FWUpgrade()
+            If FWDataPram.State <> 1 Then Exit Sub
             UpgradeFlag = True
             Rx_FW.FWUpgrade = True
             UpgradeGo = True
@@ -227,8 +229,8 @@ Public Class frmUpgrade
             ' Guards against this handler running again while it is still setting the buttons.
             If Not OnePassOnly Then
                 OnePassOnly = True
-                btnStart.Enabled = True
-                btnDelete.Enabled = True
+                btnStart.Enabled = ListView1.SelectedIndices.Count > 0
+                btnDelete.Enabled = ListView1.SelectedIndices.Count > 0
                 For Each idx In ListView1.SelectedIndices
                     MapList(0, 1) = ListView1.Items(idx).Text
                     ' This text must match the status string that List_Upgrade_Files writes
@@ -260,11 +262,13 @@ Public Class frmUpgrade
             FWDataPram.State = 1
             SaveFW_NoSecCode(MapList(0, 1))
             FWStatus = True
+        Else
+            FWDataPram.State = 0
         End If
         If FWDataPram.State <> 1 Then
             Dim result As DialogResult
             result = MessageBox.Show("This upgrade file is corrupt and will not be downloaded to the unit.!", "File is corrupt - Upgrade Aborted", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
-            PrintLine(12, "DL_FWUpgrade This upgrade file is corrupt and will not be downloaded to the unit! Filename=" & MapList(0, 1))
+            PrintLine(11, "DL_FWUpgrade This upgrade file is corrupt and will not be downloaded to the unit! Filename=" & MapList(0, 1))
             Cursor = System.Windows.Forms.Cursors.Arrow
             Exit Sub
         End If
