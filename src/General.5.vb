@@ -33,6 +33,7 @@ Partial Module General
 
         ' File number 8 is fixed, so it must not already be open elsewhere while this runs.
         FileOpen(8, FileList(0, 1), OpenMode.Input)
+        Try
         Do While Not EOF(8) ' Check for end of file.
             FileString = LineInput(8) ' Read line into variable.
             ' BlockStarted is set only at the bottom of the loop, so the marker line itself is
@@ -258,7 +259,9 @@ Partial Module General
             ' marker.
             If Pos > 0 Then BlockStarted = True
         Loop
-        FileClose(8)   ' Close File.
+        Finally
+            FileClose(8)   ' Close File.
+        End Try
     End Sub
 
 
