@@ -14,7 +14,7 @@ Partial Module General
 			' Find Free File
 			Name = Dir(App.Path & "\" & TDFileName_Logg & ".*")
 			Do Until Name = ""
-				If j < CInt(Mid(Name, Len(Name) - 2, 3)) Then j = CInt(Mid(Name, Len(Name) - 2, 3))
+				If j < Val(Mid(Name, Len(Name) - 2, 3)) Then j = Val(Mid(Name, Len(Name) - 2, 3))
 				i = i + 1
 				Name = Dir
 			Loop
@@ -72,7 +72,7 @@ Partial Module General
 			' Find Free File
 			Name = Dir(App.Path & "\" & TDFileName_Logg & ".*")
 			Do Until Name = ""
-				If j < CInt(Mid(Name, Len(Name) - 2, 3)) Then j = CInt(Mid(Name, Len(Name) - 2, 3))
+				If j < Val(Mid(Name, Len(Name) - 2, 3)) Then j = Val(Mid(Name, Len(Name) - 2, 3))
 				i = i + 1
 				Name = Dir
 			Loop
