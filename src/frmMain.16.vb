@@ -199,7 +199,7 @@ OuttaHere:
         CaliDevi(10, 2) = 0
         For n As Short = 0 To 9
             If CaliOpt(n) Then
-                CaliDevi(n, 1) = Val(CaliData(n).Text) - Val(CaliAns(2).Text) 'Difference from Average
+                CaliDevi(n, 1) = Comma_PeriodVal(CaliData(n).Text) - Val(CaliAns(2).Text) 'Difference from Average
                 CaliDevi(10, 1) = CaliDevi(10, 1) + CaliDevi(n, 1) 'Σ Dev
                 CaliDevi(n, 2) = CaliDevi(n, 1) ^ 2 'Deviation squared
                 CaliDevi(10, 2) = CaliDevi(10, 2) + CaliDevi(n, 2) 'Σ Dev^2
@@ -222,7 +222,7 @@ OuttaHere:
         'Averages the selected values
         Dim Cali_Average As Double
         For n As Short = 0 To 9
-            If CaliOpt(n) Then Cali_Average = Cali_Average + Val(CaliData(n).Text)
+            If CaliOpt(n) Then Cali_Average = Cali_Average + Comma_PeriodVal(CaliData(n).Text)
         Next
         CaliAns(2).Text = CStr(Cali_Average / CaliOpt_Cnt)
     End Sub
@@ -238,12 +238,12 @@ OuttaHere:
                 ' Both bounds are seeded from the first ticked reading.
                 ' After that it only moves outward.
                 If Not Cali_Seeded Then
-                    Cali_Low = Val(CaliData(n).Text)
-                    Cali_High = Val(CaliData(n).Text)
+                    Cali_Low = Comma_PeriodVal(CaliData(n).Text)
+                    Cali_High = Comma_PeriodVal(CaliData(n).Text)
                     Cali_Seeded = True
                 End If
-                If Cali_Low > Val(CaliData(n).Text) Then Cali_Low = Val(CaliData(n).Text)
-                If Cali_High < Val(CaliData(n).Text) Then Cali_High = Val(CaliData(n).Text)
+                If Cali_Low > Comma_PeriodVal(CaliData(n).Text) Then Cali_Low = Comma_PeriodVal(CaliData(n).Text)
+                If Cali_High < Comma_PeriodVal(CaliData(n).Text) Then Cali_High = Comma_PeriodVal(CaliData(n).Text)
             End If
         Next
         CaliAns(1).Text = CStr(Cali_High - Cali_Low)
