@@ -88,10 +88,9 @@ Public Class frmGraphMan
     End Sub
 
     ''' <summary>
-    ''' Handles Closed despite its name. Apart from COData, which is 0 here and 1 in Load, these
-    ''' values match the ones Load sends.
+    ''' Apart from COData, which is 0 here and 1 in Load, these values match the ones Load sends.
     ''' </summary>
-    Private Sub frmGraphMan_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Closed
+    Private Sub frmGraphMan_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Closed
         TDActive = False
         PState = 7
         COCmd = 23

@@ -293,10 +293,10 @@ Public Class frmOperation
         Next Ctr
     End Sub
     ''' <summary>
-    ''' Despite its name, this handles Closed. It sends command 23 with zero address, length and
-    ''' data, and resets the draw position for the next opening.
+    ''' Sends command 23 with zero address, length and data, and resets the draw position for the
+    ''' next opening.
     ''' </summary>
-    Private Sub frmGraphMan_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
+    Private Sub frmOperation_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
         TDActive = False
         PState = 7
         COCmd = 23
