@@ -10,7 +10,7 @@ Public Class HelpServiceFirmwareTests
                  Idle()
                  ' F1 on a button hands over the contents page at the button's tag.
                  Raise(Main.btnUpload, "OnHelpRequested", New HelpEventArgs(Drawing.Point.Empty))
-                 WaitFor(Function() File.Exists(Log), 10, "the browser")
+                 WaitFor(Function() File.Exists(Log) AndAlso File.ReadAllLines(Log).Length = 1, 10, "the browser")
                  Assert.EndsWith("Cal2k_Contents.htm#Start_Upload_", File.ReadAllLines(Log).Single())
                  Main.MenuItem26.PerformClick()
                  WaitFor(Function() File.ReadAllLines(Log).Length = 2, 10, "the browser again")
