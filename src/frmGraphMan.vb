@@ -106,8 +106,8 @@ Public Class frmGraphMan
     End Sub
 
     Private Sub frmGraphMan_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Load
-        Dim year_frm As Integer
-        Dim year_last As Integer
+        Dim File_Count As Integer
+        Dim Last_Number As Integer
         Dim NewFileName As String
         Dim FileNumber As String
         Dim ExtNum As Integer
@@ -135,10 +135,10 @@ Public Class frmGraphMan
             ' three characters are not an integer, such as RawCal2kTemp.txt, is skipped. Only the
             ' highest number found is kept, so gaps in the sequence are never
             ' refilled.
-            If Integer.TryParse(Mid(NewFileName, Len(NewFileName) - 2, 3), ExtNum) AndAlso year_last < ExtNum Then
-                year_last = CType(Mid(NewFileName, Len(NewFileName) - 2, 3), Integer)
+            If Integer.TryParse(Mid(NewFileName, Len(NewFileName) - 2, 3), ExtNum) AndAlso Last_Number < ExtNum Then
+                Last_Number = ExtNum
             End If
-            year_frm = year_frm + 1
+            File_Count = File_Count + 1
             NewFileName = Dir()
         Loop
 
@@ -146,7 +146,7 @@ Public Class frmGraphMan
         ' last three characters gives a fixed width. Example: a highest existing .041 gives 42,
         ' then "00042", then "042". With no earlier files the first log is .001. After .999 the
         ' count 1000 keeps only "000".
-        FileNumber = "000" & Fix(Str(year_last + 1))
+        FileNumber = "000" & Fix(Str(Last_Number + 1))
         FileNumber = Mid(FileNumber, Len(FileNumber) - 2, 3)
         NewFileName = TDFileName_Logg & "." & FileNumber
 
