@@ -148,10 +148,10 @@ Partial Module General
 
     Public Sub Load_RHDisplay()
         Dim ch As String
-        Dim cunt As Short
+        Dim Row As Short
         Dim sou1 As Boolean
         sou1 = False
-        cunt = 0
+        Row = 0
         Dim lB As Short
         Dim lE As Short
         Dim lS As Short
@@ -183,19 +183,19 @@ Partial Module General
                 lCI = InStr(lW + 1, ch, ",")
                 ' The text before the first comma is skipped; the eight fields that follow fill
                 ' columns 1 to 8.
-                RHDis(cunt, 1) = Val(Mid$(ch, lB + 1, lE - lB - 1))
-                RHDis(cunt, 2) = Trim$(Mid$(ch, lE + 1, lS - lE - 1))
-                RHDis(cunt, 3) = Trim$(Mid$(ch, lS + 1, lSt - lS - 1))
-                RHDis(cunt, 4) = Val(Mid$(ch, lSt + 1, lP - lSt - 1))
-                RHDis(cunt, 5) = Val(Mid$(ch, lP + 1, lT - lP - 1))
-                RHDis(cunt, 6) = Val(Mid$(ch, lT + 1, lW - lT - 1))
-                RHDis(cunt, 7) = Val(Mid$(ch, lW + 1, lCI - lW - 1))
+                RHDis(Row, 1) = Val(Mid$(ch, lB + 1, lE - lB - 1))
+                RHDis(Row, 2) = Trim$(Mid$(ch, lE + 1, lS - lE - 1))
+                RHDis(Row, 3) = Trim$(Mid$(ch, lS + 1, lSt - lS - 1))
+                RHDis(Row, 4) = Val(Mid$(ch, lSt + 1, lP - lSt - 1))
+                RHDis(Row, 5) = Val(Mid$(ch, lP + 1, lT - lP - 1))
+                RHDis(Row, 6) = Val(Mid$(ch, lT + 1, lW - lT - 1))
+                RHDis(Row, 7) = Val(Mid$(ch, lW + 1, lCI - lW - 1))
                 ' The last field runs to the end of the line.
-                RHDis(cunt, 8) = Val(Mid$(ch, lCI + 1, Len(ch) - lCI))
+                RHDis(Row, 8) = Val(Mid$(ch, lCI + 1, Len(ch) - lCI))
                 'cut the text at a tab character
-                If InStr(RHDis(cunt, 2), vbTab) > 0 Then RHDis(cunt, 2) = Left$(RHDis(cunt, 2), InStr(RHDis(cunt, 2), vbTab) - 1)
-                If InStr(RHDis(cunt, 3), vbTab) > 0 Then RHDis(cunt, 3) = Left$(RHDis(cunt, 3), InStr(RHDis(cunt, 3), vbTab) - 1)
-                cunt = cunt + 1
+                If InStr(RHDis(Row, 2), vbTab) > 0 Then RHDis(Row, 2) = Left$(RHDis(Row, 2), InStr(RHDis(Row, 2), vbTab) - 1)
+                If InStr(RHDis(Row, 3), vbTab) > 0 Then RHDis(Row, 3) = Left$(RHDis(Row, 3), InStr(RHDis(Row, 3), vbTab) - 1)
+                Row = Row + 1
             End If
             ' The header is set after parsing, so the "Display IN:" line itself is never read as
             ' data.
@@ -205,7 +205,7 @@ Partial Module General
             FileClose(8)
         End Try
         ' Row 0, column 0 holds the last used index, which is -1 when no rows were read.
-        RHDis(0, 0) = (cunt - 1)
-        cunt = 0
+        RHDis(0, 0) = (Row - 1)
+        Row = 0
     End Sub
 End Module
