@@ -235,15 +235,12 @@ OuttaHere:
         Dim Cali_Seeded As Boolean
         For n As Short = 0 To 9
             If CaliOpt(n) Then
-                ' Both bounds are seeded from the first ticked reading.
-                ' After that it only moves outward.
-                If Not Cali_Seeded Then
-                    Cali_Low = Comma_PeriodVal(CaliData(n).Text)
-                    Cali_High = Comma_PeriodVal(CaliData(n).Text)
-                    Cali_Seeded = True
-                End If
-                If Cali_Low > Comma_PeriodVal(CaliData(n).Text) Then Cali_Low = Comma_PeriodVal(CaliData(n).Text)
-                If Cali_High < Comma_PeriodVal(CaliData(n).Text) Then Cali_High = Comma_PeriodVal(CaliData(n).Text)
+                Dim Reading As Double = Comma_PeriodVal(CaliData(n).Text)
+                ' Both bounds are seeded from the first ticked reading. After that they only move
+                ' outward.
+                If Not Cali_Seeded Or Cali_Low > Reading Then Cali_Low = Reading
+                If Not Cali_Seeded Or Cali_High < Reading Then Cali_High = Reading
+                Cali_Seeded = True
             End If
         Next
         CaliAns(1).Text = CStr(Cali_High - Cali_Low)
