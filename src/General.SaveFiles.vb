@@ -166,8 +166,9 @@ Partial Module General
 		FileClose(8)
 	End Sub
 	' ========= UserInfo File =================
+	' Shared by Save_UserInfo and Load_FileInfo: slot 0 holds the entry count, slots 1 on the entries.
+	Public UserInfo(255) As Object
 	Public Sub Save_UserInfo()
-		Dim UserInfo As Object
 		Dim i As Short
 		' UserInfo(0) holds the entry count. At least six entries are always written.
 		If Val(UserInfo(0)) < 6 Then UserInfo(0) = 6
@@ -184,7 +185,6 @@ Partial Module General
 		FileClose(8)
 	End Sub
 	Public Sub Load_FileInfo()
-		Dim UserInfo As Object
 		Dim Buffer As String
 		Dim FindIN As Short
 		Dim Records As Short

@@ -239,9 +239,10 @@ Public Class frmLoadSetup
 
     Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
         Dim n As Integer
+        ' With no item checked, FileList(0, 1) still names an earlier file, so nothing is loaded.
+        If ListView1.CheckedItems.Count = 0 Then Exit Sub
         For n = 1 To FileList(0, 0)
             If LItems(n).Checked = True Then
-                ' When no item is checked, FileList(0, 1) keeps whatever it held before.
                 FileList(0, 1) = FileList(n, 1)
             End If
         Next
@@ -265,6 +266,8 @@ Public Class frmLoadSetup
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim n As Integer
+        ' With no item checked, FileList(0, 1) still names an earlier file, so nothing is deleted.
+        If ListView1.CheckedItems.Count = 0 Then Exit Sub
         For n = 1 To FileList(0, 0)
             If LItems(n).Checked = True Then
                 FileList(0, 1) = FileList(n, 1)

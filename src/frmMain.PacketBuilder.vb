@@ -28,17 +28,20 @@ Partial Friend Class frmMain
 		ElseIf OldHostID <> HostID Then 
 			MsgBox(MsgBoxFields(1), MsgBoxStyle.Information, MsgBoxFields(2))
 			' Zeroing all four IDs makes the next call record whatever IDs are set then, instead
-			' of warning again.
+			' of warning again. PState 0 drops the pending command, which would otherwise go out
+			' with the zeroed IDs.
 			OldHostID = 0
 			HostID = 0
 			OldDestID = 0
 			DestID = 0
+			PState = 0
 		ElseIf OldDestID <> DestID Then 
 			MsgBox(MsgBoxFields(3), MsgBoxStyle.Information, MsgBoxFields(2))
 			OldHostID = 0
 			HostID = 0
 			OldDestID = 0
 			DestID = 0
+			PState = 0
 		End If
 		
 		' Cases 8, 9, 12 and 14 leave PState as it is, so each later call sends the same request

@@ -111,10 +111,20 @@ Public Class SetupTests
                  Assert.Equal(Written, Fields())
                  Assert.True(Main.RadSUOn39.Checked)
 
+                 ' A file checked and unchecked again is neither loaded nor deleted.
+                 Scramble()
                  Main.btnSetupLoadFile.PerformClick()
                  Picker = OpenForm(Of frmLoadSetup)()
-                 Picker.ListView1.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "unit1.prg").Checked = True
+                 Dim Item As ListViewItem = Picker.ListView1.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "unit1.prg")
+                 Item.Checked = True
+                 Item.Checked = False
+                 Picker.btnLoad.PerformClick()
+                 Assert.NotEqual(Written, Fields())
                  Dialogs.Answer = DialogResult.Yes
+                 Picker.btnDelete.PerformClick()
+                 Assert.True(File.Exists(Dialogs.FileName))
+
+                 Item.Checked = True
                  Picker.btnDelete.PerformClick()
                  Assert.False(File.Exists(Dialogs.FileName))
              End Sub)

@@ -51,6 +51,15 @@ Public Class UnitJobsTests
     <Fact>
     Public Sub Set_time_sets_the_unit_clock_to_now()
         OnUi(Sub()
+                 ' A host other than the one recorded is told, and the command does not go out.
+                 Dialogs.Clear()
+                 ClearUnitLog()
+                 OldHostID = 2
+                 ClickLink(Main.lblSetTime)
+                 WaitFor(Function() Dialogs.Said(MsgBoxFields(1)), 5, "the host message")
+                 Pause(1)
+                 Assert.False(UnitSaid("CMD1"))
+                 Scan()
                  ClearUnitLog()
                  ClickLink(Main.lblSetTime)
                  WaitFor(Function() UnitSaid("CMD1 clock"), 5, "CMD1")
